@@ -1,0 +1,53 @@
+Partial Class frmMainAssets
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents rbFilterWizard As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbReportWizard As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbDefaultSort As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbRptWorkOrders As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbRptAssetMaterials As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbRptAssemblyMaterials As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbReportMaterials As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents rbRptPrintHistory As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbRptPredictive As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbDocuments As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbPrintProperty As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbPrintBarcode As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbFilterMeters As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbAddRecord As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbSaveChanges As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbFilterSelected As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbFind As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbFuelUsage As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbTripLog As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbDefaultSafety As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbVendorAssignment As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbPropertyAssignment As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rmRptFuelUsages As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents rbRptFuelCurrent As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbRptFuelAll As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbRptTrips As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents largeImages As System.Windows.Forms.ImageList
+    Friend WithEvents pageHome As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents rgRecords As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rgMeters As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rgAsset As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rgDocs As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rgDuplicate As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rgSearch As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rgExit As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents pageFilters As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents rgFilters As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents pageAsset As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents rgVehicle As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rgAssignments As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rpageReports As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents rgMainReport As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rgAssetReports As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rgPredictive As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rgLabels As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rgRptVehicles As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents ribarSearch As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents RibbonStatusBar1 As DevExpress.XtraBars.Ribbon.RibbonStatusBar
+    Friend WithEvents LayoutControl1 As DevExpress.XtraLayout.LayoutControl
+End Class

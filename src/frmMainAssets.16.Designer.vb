@@ -1,0 +1,64 @@
+Partial Class frmMainAssets
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents gridLinked As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView5 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colLinkID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colParentID2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colChildID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDescription3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents picBarcode As System.Windows.Forms.PictureBox
+    Friend WithEvents btnAppraisal As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents picPicture As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents btnClearProperty As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnOpenPicture As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSetPicture As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSelectProperty As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnExportPicture As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtPropertyPhone As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPropertyContactTitle As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPropertyContact As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPropertyState As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPropertyCity As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPropertyPostal As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPropertyAddress2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPropertyAddress1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPropertyDescription As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents btnOpenAttachment As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnBarcodeExport As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnBarcodeGetSerial As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnBarcodeDesigner As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtBarcode As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents btnEditAttachment As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents gridAttachments As DevExpress.XtraGrid.GridControl
+    Friend WithEvents bsAttachments As System.Windows.Forms.BindingSource
+    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colAttachID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colParentID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colModule As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colLink As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAttType As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDescription2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents txtVehicleNotes As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents dataAttachments As DevExpress.XtraEditors.DataNavigator
+    Friend WithEvents dateAppraisalDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dateVehicleRenewal As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents txtVehicleState As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtVehicleLicense As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtVehicleYear As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtOriginalValue As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents txtAppraisedValue As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents txtSalvageValue As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents txtUsefulLife As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents txtUser1 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtUser3 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtUser4 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtUser2 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtUser5 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtUser7 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtUser8 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtUser6 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents LayoutControlGroup3 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents groupUserFields As DevExpress.XtraLayout.LayoutControlGroup
+
+End Class

@@ -1,0 +1,93 @@
+Imports DevExpress.LookAndFeel
+Imports DevExpress.UserSkins
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraEditors.Controls
+Imports DevExpress.XtraGrid.Views.Grid
+Imports DevExpress.XtraGrid.Views.Grid.ViewInfo
+Imports DevExpress.XtraLayout.Utils
+Imports DevExpress.XtraSplashScreen
+Partial Class frmMainAssets
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+#Region " Events "
+    ''' <summary>
+    ''' Applies the saved skin and grid layout, loads all data, fills the lookup lists, then applies
+    ''' the user's rights last, so the rights act on fully filled controls.
+    ''' </summary>
+    Private Sub ucEquipment_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Dim uLF As UserLookAndFeel
+
+        ' Bonus skins must be registered before the saved skin name is applied, or a saved bonus
+        ' skin name would not resolve.
+        DevExpress.UserSkins.BonusSkins.Register()
+
+        uLF = UserLookAndFeel.Default
+        DefaultLookAndFeel1.LookAndFeel.SkinName = _
+        GetSetting("Maintenance Coordinator", "LookandFeel", "Skin", uLF.ToString)
+
+        ' A missing value counts as RELOAD, so the saved layout is restored on first run too. Any
+        ' other value skips the restore for this load only, because the next step writes RELOAD
+        ' back.
+        If GetSetting("Maintenance Coordinator", "Assets", "MainGrid", "RELOAD") = "RELOAD" Then
+            gridLookup.MainView.RestoreLayoutFromRegistry(regKey)
+        End If
+
+        SaveSetting("Maintenance Coordinator", "Assets", "MainGrid", "RELOAD")
+
+        RefreshData()
+        modAssets.FillQuickCombo(cboManufacturer, 4010, False)
+        modAssets.FillQuickCombo(cboClassification, 20, False)
+        modAssets.FillQuickCombo(cboAccount, 4008, False)
+        modAssets.FillQuickCombo(cboLeaseCompany, 4034, False)
+        modAssets.FillQuickCombo(cboSpecialField, 4012, False)
+        modAssets.FillQuickCombo(cboLocation, 10, False)
+        modAssets.FillQuickCombo(cboBuilding, 4014, False)
+        modAssets.FillQuickCombo(cboRoom, 4016, False)
+        ' Clearing first keeps the list from growing duplicates if this runs again. The blank
+        ' first entry lets ownership be left unset.
+        With cboOwnership.Properties.Items
+            .Clear()
+            .Add("")
+            .Add("Company Owned")
+            .Add("Client Owned")
+            .Add("Leased")
+        End With
+
+        ApplyUserRights()
+        Me.Activate()
+
+    End Sub
+
+    ''' <summary>
+    ''' Reloads every table the screen shows from the database, replacing the rows currently held in
+    ''' the dataset.
+    ''' </summary>
+    Private Sub RefreshData()
+        ' If any Fill fails, the message is shown and every later step is skipped. Tables filled
+        ' before the failure keep their new rows, the later ones keep their old rows, and the sort
+        ' and selected page are left unchanged.
+        On Error GoTo Err_Marker
+
+        taAssets.Fill(Me.EvvaRixDataSet.Equipment)
+        taAttachments.Fill(Me.EvvaRixDataSet.Attachments)
+        taAssemblies.Fill(Me.EvvaRixDataSet.Assemblies)
+        taEquipLog.Fill(Me.EvvaRixDataSet.EquipLog)
+        taRec_Links.Fill(Me.EvvaRixDataSet.Rec_Links)
+        taSpecial.Fill(Me.EvvaRixDataSet.Special)
+        ckFilterRow.Checked = False
+
+        modWorkFunctions.GetTaskTypes()
+
+        ' The sort is set after all tables are filled, so the asset list opens ordered by
+        ' Description.
+        bsAssets.Sort = "Description"
+        RibbonControl1.SelectedPage = pageHome
+
+        Exit Sub
+Err_Marker:
+        MessageBox.Show(Err.Description, "Refresh Data", MessageBoxButtons.OK, MessageBoxIcon.Error)
+    End Sub
+#End Region
+
+End Class
