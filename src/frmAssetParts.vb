@@ -154,7 +154,7 @@ Public Class frmAssetParts
     ElseIf e.Button.ButtonType = DevExpress.XtraEditors.NavigatorButtonType.Append Then
       'Bill of Materials Add
       e.Handled = True
-      Dim strLookup As New daltatoMainLookups.clsLookups()
+      Dim strLookup As New sstMainLookups.clsLookups()
       Dim retRes = strLookup.ShowParts(MainConnect, False, False, "")
 
       If retRes = DialogResult.OK Then

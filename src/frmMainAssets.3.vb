@@ -14,9 +14,13 @@ Partial Class frmMainAssets
     ''' Applies the saved skin and grid layout, loads all data, fills the lookup lists, then applies
     ''' the user's rights last, so the rights act on fully filled controls.
     ''' </summary>
-    Private Sub ucEquipment_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ucEquipment_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim uLF As UserLookAndFeel
+
+        regKey = "Software\Maintenance Coordinator\Assets\MainGrid"
+        ReDim modWorkFunctions.TaskType(11)
+        modWorkFunctions.SettingsGuid = New Guid("2AAAAAAA-BBBB-CCCC-DDDD-1EEEEEEEEEEE")
 
         ' Bonus skins must be registered before the saved skin name is applied, or a saved bonus
         ' skin name would not resolve.
@@ -35,7 +39,10 @@ Partial Class frmMainAssets
 
         SaveSetting("Maintenance Coordinator", "Assets", "MainGrid", "RELOAD")
 
+        AddingRecord = True
         RefreshData()
+        AddingRecord = False
+        UpdateCurrent()
         modAssets.FillQuickCombo(cboManufacturer, 4010, False)
         modAssets.FillQuickCombo(cboClassification, 20, False)
         modAssets.FillQuickCombo(cboAccount, 4008, False)

@@ -881,6 +881,8 @@ Module modWorkFunctions
                 EquipDataSet = New EvvaRixDataSet
                 addNew = EquipDataSet.Tables("EquipLog").NewRow
                 addNew.BeginEdit()
+                addNew("LogID") = Guid.NewGuid
+                addNew("EquipID") = RecDR.Item("AssetID")
                 If Not IsDBNull(RecDR.Item("CompletionDate")) Then
                     addNew("Date") = RecDR.Item("CompletionDate")
                 Else
@@ -937,6 +939,7 @@ Module modWorkFunctions
                 HistoryText += PartsUsed(WorkGuid)
                 addNew("Details") = HistoryText
                 addNew.EndEdit()
+                EquipDataSet.Tables("EquipLog").Rows.Add(addNew)
                 Try
                     Dim cb As New SqlCommandBuilder(da)
                     da.UpdateCommand = cb.GetUpdateCommand

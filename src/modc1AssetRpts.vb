@@ -1655,7 +1655,7 @@ Module modc1AssetRpts
                     End If
                     RndrCell(rtable, ttlCtr, 1, AssetName(rdr.Item("AssetUID")), 8, , "Left", "All")
                     rtable.Cells(ttlCtr, 1).SpanCols = 3
-                    RndrCell(rtable, ttlCtr, 4, AssetReference(rdr.Item("AssetUID")), 8, , "Left", "All")
+                    RndrCell(rtable, ttlCtr, 4, EquipReference(rdr.Item("AssetUID")), 8, , "Left", "All")
                     rtable.Cells(ttlCtr, 4).SpanCols = 2
                     If Not IsDBNull(rdr.Item("Meter")) Then
                         RndrCell(rtable, ttlCtr, 6, FormatNumber(rdr.Item("Meter"), 1), 8, , "Right", "All")

@@ -73,7 +73,7 @@ Namespace EvvaRixDataSetTableAdapters
             TableMapping.ColumnMappings.Add("ParentName", "ParentName")
             TableMapping.ColumnMappings.Add("PurchaseDate", "PurchaseDate")
             TableMapping.ColumnMappings.Add("Selected", "Selected")
-            TableMapping.ColumnMappings.Add("ServiceDate", "ServiceDate1")
+            TableMapping.ColumnMappings.Add("ServiceDate", "ServiceDate")
             Me._adapter.TableMappings.Add(TableMapping)
             Me._adapter.DeleteCommand = New System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
