@@ -386,8 +386,21 @@ Namespace DevExpress.XtraEditors
 
         Private Sub EditorValidated(sender As Object, e As EventArgs)
             Commit()
+            WriteBindings()
+        End Sub
+
+        ''' <summary>
+        ''' A value the user gave: it becomes EditValue and goes to the bound fields at once, since
+        ''' Mono's Form.Validate does not validate controls.
+        ''' </summary>
+        Protected Sub UserChanged(newValue As Object)
+            EditValue = newValue
+            WriteBindings()
+        End Sub
+
+        Private Sub WriteBindings()
             For Each b As Binding In DataBindings
-                If b.DataSourceUpdateMode <> DataSourceUpdateMode.Never Then b.WriteValue()
+                If b.IsBinding AndAlso b.DataSourceUpdateMode <> DataSourceUpdateMode.Never AndAlso b.BindingManagerBase.Count > 0 Then b.WriteValue()
             Next
         End Sub
 
@@ -426,7 +439,7 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Private Sub EditorTextChanged(sender As Object, e As EventArgs)
-            If Not pushing AndAlso LiveUpdate Then EditValue = ParseText(editor.Text)
+            If Not pushing AndAlso LiveUpdate Then UserChanged(ParseText(editor.Text))
         End Sub
 
         Protected Overrides Sub Commit()
@@ -560,7 +573,7 @@ Namespace DevExpress.XtraEditors
             Dim drop As New ToolStripDropDown()
             drop.Items.Add(New ToolStripControlHost(cal))
             AddHandler cal.DateSelected, Sub(s, de)
-                                             EditValue = de.Start.Date
+                                             UserChanged(de.Start.Date)
                                              drop.Close()
                                              editor.Focus()
                                          End Sub
@@ -611,7 +624,7 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             Properties.Items.Owner = Me
-            AddHandler Box.SelectedIndexChanged, Sub() If Not pushing AndAlso Box.SelectedIndex >= 0 Then EditValue = Box.SelectedItem
+            AddHandler Box.SelectedIndexChanged, Sub() If Not pushing AndAlso Box.SelectedIndex >= 0 Then UserChanged(Box.SelectedItem)
         End Sub
 
         Public Shadows ReadOnly Property Properties As RepositoryItemComboBox
@@ -719,7 +732,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Private Sub BoxCheckedChanged(sender As Object, e As EventArgs)
-            If Not pushing Then EditValue = Box.Checked
+            If Not pushing Then UserChanged(Box.Checked)
             RaiseEvent CheckedChanged(Me, e)
         End Sub
 
