@@ -2,12 +2,12 @@
 
 ''' <summary>
 ''' Points the program's two connections at the SQL Server stand-in that tests/run.sh starts on
-''' port 14331, so the tests never meet the databases of a running program (port 14330).
+''' the port in TEST_SQL_PORT, so the tests never meet the databases of a running program.
 ''' </summary>
 Public Class TestDatabases
     Public Sub New()
         For Each name In {"EvvaRixConnectionString", "MCWorkConnectionString"}
-            JaltaVan.My.MySettings.Default(name) = CStr(JaltaVan.My.MySettings.Default(name)).Replace(",14330;", ",14331;")
+            JaltaVan.My.MySettings.Default(name) = CStr(JaltaVan.My.MySettings.Default(name)).Replace(",14330;", "," & Environment.GetEnvironmentVariable("TEST_SQL_PORT") & ";")
         Next
     End Sub
 End Class

@@ -130,17 +130,14 @@ Namespace DevExpress.XtraLayout
             End Get
         End Property
 
-        ''' <summary>Set by the LayoutControl from its own once it has one; the bindings then start.</summary>
+        ''' <summary>An item has a context of its own, so its bindings start as they are added.</summary>
         Public Property BindingContext As BindingContext Implements IBindableComponent.BindingContext
             Get
+                If context Is Nothing Then context = New BindingContext()
                 Return context
             End Get
             Set(value As BindingContext)
                 context = value
-                If bindings Is Nothing Then Return
-                For Each b As Binding In bindings
-                    System.Windows.Forms.BindingContext.UpdateBinding(value, b)
-                Next
             End Set
         End Property
 
@@ -330,24 +327,6 @@ Namespace DevExpress.XtraLayout
                     Return
                 End If
             Next
-        End Sub
-
-        ''' <summary>Items take this control's BindingContext, so their bound Text follows the data.</summary>
-        Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
-            MyBase.OnBindingContextChanged(e)
-            If rootGroup IsNot Nothing Then ShareContext(rootGroup)
-        End Sub
-
-        Private Sub ShareContext(item As BaseLayoutItem)
-            If item.BindingContext IsNot BindingContext Then item.BindingContext = BindingContext
-            For Each k As BaseLayoutItem In item.Children()
-                ShareContext(k)
-            Next
-        End Sub
-
-        Protected Overrides Sub OnHandleCreated(e As EventArgs)
-            MyBase.OnHandleCreated(e)
-            If rootGroup IsNot Nothing Then ShareContext(rootGroup)
         End Sub
     End Class
 End Namespace
