@@ -39,6 +39,8 @@ Partial Class frmMainAssets
 
         SaveSetting("Maintenance Coordinator", "Assets", "MainGrid", "RELOAD")
 
+        ' Mono's Binding cannot put DBNull into a PictureBox's Image; UpdateCurrent shows the barcode.
+        picBarcode.DataBindings("Image").ControlUpdateMode = ControlUpdateMode.Never
         AddingRecord = True
         RefreshData()
         AddingRecord = False

@@ -28,6 +28,10 @@ Partial Class frmMainAssets
         If drv IsNot Nothing AndAlso Not IsDBNull(drv.Item("SafetyInsID")) Then
             txtSafetyIns.Text = modWorkFunctions.InstructionTitle(drv.Item("SafetyInsID"))
         End If
+        picBarcode.Image = Nothing
+        If drv IsNot Nothing AndAlso Not IsDBNull(drv.Item("Barcode")) Then
+            picBarcode.Image = Image.FromStream(New IO.MemoryStream(CType(drv.Item("Barcode"), Byte())))
+        End If
         ShowProperty()
     End Sub
 

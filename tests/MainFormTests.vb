@@ -18,4 +18,50 @@ Public Class MainFormTests
             Assert.Equal("Aaa Loaded Forklift (LF-1)", form.lblCurrentRecord.Caption)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub MovingToAnotherAssetUpdatesTheStatusBarAndChildLists()
+        Dim first As Guid = TestDb.AddAsset("Aab Moving First")
+        Dim second As Guid = TestDb.AddAsset("Aac Moving Second", "MS-2")
+        TestDb.Exec(TestDb.Main, "INSERT INTO EquipLog (LogID, EquipID, Entry) VALUES (@id, @a, 'First log')", "@id", Guid.NewGuid, "@a", first)
+        TestDb.Exec(TestDb.Main, "INSERT INTO EquipLog (LogID, EquipID, Entry) VALUES (@id, @a, 'Second log')", "@id", Guid.NewGuid, "@a", second)
+        Using form = Ui.OpenMain()
+            form.bsAssets.Position = form.bsAssets.Find("EquipID", first)
+            Assert.Equal("First log", CType(form.bsEquipLog.Current, DataRowView)("Entry"))
+            form.bsAssets.MoveNext()
+            Assert.Equal("Aac Moving Second (MS-2)", form.lblCurrentRecord.Caption)
+            Assert.Equal("Record " & (form.bsAssets.Position + 1) & " of " & form.bsAssets.Count, form.lblRecordxOFx.Caption)
+            Assert.Equal(1, form.bsEquipLog.Count)
+            Assert.Equal("Second log", CType(form.bsEquipLog.Current, DataRowView)("Entry"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WithheldRightsDisableTheCommandsThatChangeData()
+        TestDb.AddAsset("Rights Asset")
+        Using form = Ui.OpenMain(False)
+            Assert.False(form.rbDBAddNew.Enabled)
+            Assert.False(form.rbSaveChanges.Enabled)
+            Assert.False(form.rbDBDelete.Enabled)
+            Assert.False(form.dataAssemblies.Buttons.Append.Enabled)
+            Assert.False(form.dataHistory.Buttons.Remove.Enabled)
+            Assert.False(form.btnManufacturer.Enabled)
+            Assert.False(form.btnMechanic.Enabled)
+        End Using
+        Using form = Ui.OpenMain()
+            Assert.True(form.rbDBAddNew.Enabled)
+            Assert.True(form.dataHistory.Buttons.Remove.Enabled)
+            Assert.True(form.btnMechanic.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnEmptyDatabaseOpensWithNoRecords()
+        TestDb.Exec(TestDb.Main, "DELETE FROM Equipment")
+        Using form = Ui.OpenMain()
+            Assert.Equal("No Records", form.lblRecordxOFx.Caption)
+            Assert.Equal("No Current Record", form.lblCurrentRecord.Caption)
+            Assert.Equal(0, form.bsAssemblies.Count)
+        End Using
+    End Sub
 End Class

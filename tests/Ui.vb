@@ -2,11 +2,11 @@ Imports JaltaVan
 
 ''' <summary>Opens the main form as the start does, and answers the dialogs it opens as a user would.</summary>
 Module Ui
-    ''' <summary>Creates and shows frmMainAssets with the rights the start grants.</summary>
-    Public Function OpenMain() As frmMainAssets
-        MCGlobals.AllowAdd = True
-        MCGlobals.AllowUpdate = True
-        MCGlobals.AllowDelete = True
+    ''' <summary>Creates and shows frmMainAssets with the rights the start grants (or none).</summary>
+    Public Function OpenMain(Optional ByVal rights As Boolean = True) As frmMainAssets
+        MCGlobals.AllowAdd = rights
+        MCGlobals.AllowUpdate = rights
+        MCGlobals.AllowDelete = rights
         Dim form As New frmMainAssets
         form.Show()
         Application.DoEvents()
@@ -44,6 +44,11 @@ Module Ui
         Find(Of Button)(form, Function(b) b.Name = button OrElse b.Text.Replace("&", "") = button).PerformClick()
     End Sub
 
+    ''' <summary>Clicks the navigator's button that shows the given glyph (+, -, ok, x, |<, <, >, >|).</summary>
+    Public Sub ClickNavigator(ByVal navigator As Control, ByVal glyph As String)
+        Find(Of ToolStrip)(navigator, Function(s) True).Items.Cast(Of ToolStripItem).First(Function(i) i.Text = glyph).PerformClick()
+    End Sub
+
     ''' <summary>The first control of type T on the form that matches.</summary>
     Public Function Find(Of T As Control)(ByVal parent As Control, ByVal match As Func(Of T, Boolean)) As T
         For Each c As Control In parent.Controls
@@ -53,6 +58,18 @@ Module Ui
             If hit IsNot Nothing Then Return hit
         Next
         Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' Runs an action that prints with the printer stand-in, into a fresh folder, and returns the
+    ''' text of the pages printed ("" when nothing was printed).
+    ''' </summary>
+    Public Function Printed(ByVal action As Action) As String
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString)
+        Environment.SetEnvironmentVariable("PRINT_FOLDER", folder)
+        action()
+        If Not IO.Directory.Exists(folder) Then Return ""
+        Return String.Join(vbLf, IO.Directory.GetFiles(folder).Select(AddressOf IO.File.ReadAllText))
     End Function
 
     ''' <summary>Answers the next lookup dialog by choosing the item whose text contains pick.</summary>
