@@ -332,12 +332,12 @@ Namespace DevExpress.XtraBars.Ribbon
         Private Function MakePage(page As RibbonPage) As Control
             Dim flow As New FlowLayoutPanel() With {.Dock = DockStyle.Fill, .WrapContents = False, .AutoScroll = True, .Visible = False}
             For Each grp As RibbonPageGroup In page.Groups
-                Dim strip As New ToolStrip() With {.Dock = DockStyle.Fill, .GripStyle = ToolStripGripStyle.Hidden, .ImageScalingSize = New Size(32, 32)}
+                Dim strip As New ToolStrip() With {.Dock = DockStyle.None, .AutoSize = True, .Location = New Point(3, 16),
+                    .GripStyle = ToolStripGripStyle.Hidden, .ImageScalingSize = New Size(32, 32), .BackColor = Color.Transparent}
                 For Each link As BarItemLink In grp.ItemLinks
                     strip.Items.Add(MakeButton(link, True))
                 Next
-                Dim box As New GroupBox() With {.Text = grp.Text, .Height = Height - header.Height - 12}
-                box.Width = Math.Max(strip.PreferredSize.Width, TextRenderer.MeasureText(grp.Text, Font).Width) + 16
+                Dim box As New GroupBox() With {.Text = grp.Text, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink}
                 box.Controls.Add(strip)
                 flow.Controls.Add(box)
             Next

@@ -280,8 +280,8 @@ Namespace DevExpress.XtraEditors
 
     ''' <summary>
     ''' An editor: a container around one WinForms control that shows EditValue. Text and EditValue
-    ''' raise TextChanged and EditValueChanged, so WinForms data binding works both ways; a bound
-    ''' value is written back when the inner control is validated, as WinForms does.
+    ''' raise TextChanged and EditValueChanged, so WinForms data binding works both ways; what the
+    ''' user changes is written to the bound fields at once.
     ''' </summary>
     Public MustInherit Class BaseEdit
         Inherits Control
@@ -290,6 +290,8 @@ Namespace DevExpress.XtraEditors
         Protected ReadOnly repo As RepositoryItem
         ''' <summary>True while the inner control is being set from EditValue.</summary>
         Protected pushing As Boolean
+        ''' <summary>True while typed text is being read, so the text is not rewritten under the user.</summary>
+        Protected typing As Boolean
         Private value As Object
         Private tip As SuperToolTip
 
@@ -359,7 +361,7 @@ Namespace DevExpress.XtraEditors
         ''' <summary>Shows EditValue in the inner control.</summary>
         Friend Overridable Sub ShowValue()
             Dim s As String = FormatValue(EditValue)
-            If editor.Text = s Then Return
+            If typing OrElse editor.Text = s Then Return
             pushing = True
             editor.Text = s
             pushing = False
@@ -386,12 +388,11 @@ Namespace DevExpress.XtraEditors
 
         Private Sub EditorValidated(sender As Object, e As EventArgs)
             Commit()
-            WriteBindings()
         End Sub
 
         ''' <summary>
-        ''' A value the user gave: it becomes EditValue and goes to the bound fields at once, since
-        ''' Mono's Form.Validate does not validate controls.
+        ''' A value the user gave: it becomes EditValue and goes to the bound fields at once (Mono's
+        ''' Form.Validate does not validate controls, and toolbar clicks take no focus).
         ''' </summary>
         Protected Sub UserChanged(newValue As Object)
             EditValue = newValue
@@ -431,20 +432,15 @@ Namespace DevExpress.XtraEditors
             Return New RepositoryItemTextEdit()
         End Function
 
-        ''' <summary>Typed text is the value at once, except where it is parsed on leaving (dates, numbers).</summary>
-        Protected Overridable ReadOnly Property LiveUpdate As Boolean
-            Get
-                Return True
-            End Get
-        End Property
-
+        ''' <summary>Typed text is read as the value at once; the text is shown formatted again on leaving.</summary>
         Private Sub EditorTextChanged(sender As Object, e As EventArgs)
-            If Not pushing AndAlso LiveUpdate Then UserChanged(ParseText(editor.Text))
+            If pushing Then Return
+            typing = True
+            UserChanged(ParseText(editor.Text))
+            typing = False
         End Sub
 
         Protected Overrides Sub Commit()
-            If LiveUpdate Then Return
-            EditValue = ParseText(editor.Text)
             ShowValue()
         End Sub
 
@@ -547,12 +543,6 @@ Namespace DevExpress.XtraEditors
             Return New RepositoryItemDateEdit()
         End Function
 
-        Protected Overrides ReadOnly Property LiveUpdate As Boolean
-            Get
-                Return False
-            End Get
-        End Property
-
         Protected Overrides Function FormatValue(v As Object) As String
             If TypeOf v Is Date Then Return CDate(v).ToShortDateString()
             Return MyBase.FormatValue(v)
@@ -595,12 +585,6 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Protected Overrides ReadOnly Property ShowsButtons As Boolean
-            Get
-                Return False
-            End Get
-        End Property
-
-        Protected Overrides ReadOnly Property LiveUpdate As Boolean
             Get
                 Return False
             End Get
@@ -909,16 +893,16 @@ Namespace DevExpress.XtraEditors
     End Enum
 
     Public Class NavigatorButton
-        Friend ReadOnly View As New Button() With {.Dock = DockStyle.Left, .Width = 20, .TabStop = False}
+        Friend ReadOnly View As New ToolStripButton()
+        Private shown As Boolean = True
 
         Friend Sub New(type As NavigatorButtonType, glyph As String)
             ButtonType = type
             View.Text = glyph
+            View.ToolTipText = type.ToString()
         End Sub
 
         Public ReadOnly Property ButtonType As NavigatorButtonType
-
-        Private shown As Boolean = True
 
         Public Property Visible As Boolean
             Get
@@ -926,7 +910,7 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(value As Boolean)
                 shown = value
-                View.Visible = value
+                View.Available = value
             End Set
         End Property
 
@@ -969,26 +953,26 @@ Namespace DevExpress.XtraEditors
     Public Delegate Sub NavigatorButtonClickEventHandler(sender As Object, e As NavigatorButtonClickEventArgs)
 
     ''' <summary>
-    ''' Buttons that move through, add to, remove from, end or cancel the edit of its DataSource, a
-    ''' BindingSource. Each raises ButtonClick first; one the handler leaves unhandled then does the
-    ''' BindingSource's own action. A label shows the current record and the count.
+    ''' A strip of buttons that move through, add to, remove from, end or cancel the edit of its
+    ''' DataSource, a BindingSource. Each raises ButtonClick first; one the handler leaves unhandled
+    ''' then does the BindingSource's own action. The strip ends with the record number and count.
     ''' </summary>
     Public Class DataNavigator
         Inherits Control
 
-        Private ReadOnly position As New Label() With {.Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleLeft}
+        Private ReadOnly strip As New ToolStrip() With {.Dock = DockStyle.Fill, .AutoSize = False, .GripStyle = ToolStripGripStyle.Hidden, .Padding = Padding.Empty}
+        Private ReadOnly position As New ToolStripLabel()
         Private source As BindingSource
 
         Public Event ButtonClick As NavigatorButtonClickEventHandler
 
         Public Sub New()
-            Controls.Add(position)
-            Dim all As NavigatorButton() = Buttons.All()
-            For i As Integer = all.Length - 1 To 0 Step -1
-                Dim b As NavigatorButton = all(i)
+            For Each b As NavigatorButton In Buttons.All()
                 AddHandler b.View.Click, Sub() OnButtonClick(b)
-                Controls.Add(b.View)
+                strip.Items.Add(b.View)
             Next
+            strip.Items.Add(position)
+            Controls.Add(strip)
         End Sub
 
         Public ReadOnly Property Buttons As New NavigatorButtons()
@@ -1013,7 +997,7 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Private Sub ShowPosition(sender As Object, e As EventArgs)
-            position.Text = If(source Is Nothing OrElse source.Count = 0, "", String.Format(" {0} of {1}", source.Position + 1, source.Count))
+            position.Text = If(source Is Nothing OrElse source.Count = 0, "", String.Format("{0} of {1}", source.Position + 1, source.Count))
         End Sub
 
         Private Sub ListChanged(sender As Object, e As ListChangedEventArgs)

@@ -246,6 +246,7 @@ Namespace DevExpress.XtraGrid
         Private source As Object
         Private view As BaseView
         Private initializing As Boolean
+        Private filterShown As Boolean
         Private baseFilter As String
         Private appliedFilter As String
 
@@ -337,7 +338,8 @@ Namespace DevExpress.XtraGrid
             For Each col As DataGridViewColumn In grid.Columns
                 groupBy.Items.Add(col.HeaderText)
             Next
-            filterRow.Visible = gv IsNot Nothing AndAlso gv.OptionsView.ShowAutoFilterRow
+            filterShown = gv IsNot Nothing AndAlso gv.OptionsView.ShowAutoFilterRow
+            filterRow.Visible = filterShown
             filterRow.Controls.Clear()
             For Each col As DataGridViewColumn In grid.Columns
                 Dim box As New TextBox() With {.Tag = col}
@@ -358,8 +360,13 @@ Namespace DevExpress.XtraGrid
             Next
         End Sub
 
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            PlaceFilterBoxes()
+        End Sub
+
         Private Sub PlaceFilterBoxes()
-            If Not filterRow.Visible Then Return
+            If Not filterShown Then Return
             Dim x As Integer = If(grid.RowHeadersVisible, grid.RowHeadersWidth, 0) - grid.HorizontalScrollingOffset + 1
             For Each box As Control In filterRow.Controls.Cast(Of Control)().OrderBy(Function(b) CType(b.Tag, DataGridViewColumn).DisplayIndex).ToList()
                 Dim col As DataGridViewColumn = CType(box.Tag, DataGridViewColumn)
@@ -378,7 +385,7 @@ Namespace DevExpress.XtraGrid
             If bs.Filter <> appliedFilter Then baseFilter = bs.Filter
             Dim parts As New List(Of String)
             If Not String.IsNullOrEmpty(baseFilter) Then parts.Add("(" & baseFilter & ")")
-            If filterRow.Visible Then
+            If filterShown Then
                 For Each box As Control In filterRow.Controls
                     If box.Text = "" Then Continue For
                     Dim pattern As New StringBuilder()

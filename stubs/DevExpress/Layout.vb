@@ -220,6 +220,8 @@ Namespace DevExpress.XtraLayout
 
         Private rootGroup As LayoutControlGroup
         Private initializing As Boolean
+        ''' <summary>The form's auto-scaling moves and sizes the controls; item places follow by this factor.</summary>
+        Private scaling As New SizeF(1, 1)
         Private captionFont As Font
         ''' <summary>Where each shown item is, in this control's coordinates.</summary>
         Private ReadOnly places As New Dictionary(Of BaseLayoutItem, Rectangle)
@@ -257,7 +259,17 @@ Namespace DevExpress.XtraLayout
             places.Clear()
             headers.Clear()
             Place(rootGroup, New Rectangle(rootGroup.Location, rootGroup.Size), True)
+            For Each item As BaseLayoutItem In places.Keys.ToList()
+                Dim r As Rectangle = places(item)
+                places(item) = Rectangle.FromLTRB(CInt(r.Left * scaling.Width), CInt(r.Top * scaling.Height), CInt(r.Right * scaling.Width), CInt(r.Bottom * scaling.Height))
+            Next
             Invalidate()
+        End Sub
+
+        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+            MyBase.ScaleControl(factor, specified)
+            scaling = New SizeF(scaling.Width * factor.Width, scaling.Height * factor.Height)
+            Arrange()
         End Sub
 
         ''' <summary>
@@ -279,10 +291,10 @@ Namespace DevExpress.XtraLayout
                 Place(k, kr, shown AndAlso (tabs Is Nothing OrElse k Is tabs.SelectedTabPage))
             Next
             If tabs Is Nothing OrElse Not shown Then Return
-            Dim x As Integer = r.X + dx
+            Dim x As Integer = CInt((r.X + dx) * scaling.Width)
             For Each k As BaseLayoutItem In kids
                 Dim w As Integer = TextRenderer.MeasureText(k.Text, Font).Width + 16
-                headers.Add(Tuple.Create(New Rectangle(x, r.Y + dy - 24, w, 22), tabs, k))
+                headers.Add(Tuple.Create(New Rectangle(x, CInt((r.Y + dy - 24) * scaling.Height), w, CInt(22 * scaling.Height)), tabs, k))
                 x += w
             Next
         End Sub
