@@ -9,41 +9,6 @@ Imports DevExpress.Utils
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraEditors.Repository
 
-Namespace DevExpress.Utils
-    ''' <summary>A list that tells its owner when it changes.</summary>
-    Public Class ItemCollection(Of T)
-        Inherits Collection(Of T)
-
-        Friend Changed As Action
-
-        Public Sub AddRange(items As IEnumerable(Of T))
-            For Each i As T In items
-                Add(i)
-            Next
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As T)
-            MyBase.InsertItem(index, item)
-            If Changed IsNot Nothing Then Changed()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            If Changed IsNot Nothing Then Changed()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            If Changed IsNot Nothing Then Changed()
-        End Sub
-
-        Protected Overrides Sub SetItem(index As Integer, item As T)
-            MyBase.SetItem(index, item)
-            If Changed IsNot Nothing Then Changed()
-        End Sub
-    End Class
-End Namespace
-
 Namespace DevExpress.XtraEditors.Mask
     Public Enum MaskType
         None
@@ -292,7 +257,7 @@ Namespace DevExpress.XtraEditors
         Protected pushing As Boolean
         ''' <summary>True while typed text is being read, so the text is not rewritten under the user.</summary>
         Protected typing As Boolean
-        Private value As Object
+        Private current As Object
         Private tip As SuperToolTip
 
         Public Event EditValueChanged As EventHandler
@@ -303,7 +268,6 @@ Namespace DevExpress.XtraEditors
             editor = CreateEditor()
             editor.Dock = DockStyle.Fill
             Controls.Add(editor)
-            AddHandler editor.Validated, AddressOf EditorValidated
             AddHandler DataBindings.CollectionChanged, AddressOf BindingAdded
         End Sub
 
@@ -325,11 +289,11 @@ Namespace DevExpress.XtraEditors
 
         Public Property EditValue As Object
             Get
-                Return value
+                Return current
             End Get
             Set(newValue As Object)
-                If Object.Equals(newValue, value) Then Return
-                value = newValue
+                If Object.Equals(newValue, current) Then Return
+                current = newValue
                 ShowValue()
                 OnEditValueChanged(EventArgs.Empty)
             End Set
@@ -367,10 +331,6 @@ Namespace DevExpress.XtraEditors
             pushing = False
         End Sub
 
-        ''' <summary>Takes what the user left in the inner control as the value.</summary>
-        Protected Overridable Sub Commit()
-        End Sub
-
         Friend Overridable Sub ApplyProperties()
         End Sub
 
@@ -384,10 +344,6 @@ Namespace DevExpress.XtraEditors
                                      If ce.DesiredType Is GetType(Boolean) Then ce.Value = False
                                  End Sub
             AddHandler b.Parse, Sub(s, ce) If ce.Value Is Nothing Then ce.Value = DBNull.Value
-        End Sub
-
-        Private Sub EditorValidated(sender As Object, e As EventArgs)
-            Commit()
         End Sub
 
         ''' <summary>
@@ -416,6 +372,7 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             AddHandler editor.TextChanged, AddressOf EditorTextChanged
+            AddHandler editor.Validated, Sub() ShowValue()
         End Sub
 
         Public ReadOnly Property Properties As RepositoryItemTextEdit
@@ -438,10 +395,6 @@ Namespace DevExpress.XtraEditors
             typing = True
             UserChanged(ParseText(editor.Text))
             typing = False
-        End Sub
-
-        Protected Overrides Sub Commit()
-            ShowValue()
         End Sub
 
         Friend Overrides Sub ApplyProperties()
@@ -678,6 +631,7 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             AddHandler Box.CheckedChanged, AddressOf BoxCheckedChanged
+            EditValue = False
         End Sub
 
         Public ReadOnly Property Properties As RepositoryItemCheckEdit

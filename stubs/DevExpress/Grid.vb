@@ -247,6 +247,7 @@ Namespace DevExpress.XtraGrid
         Private view As BaseView
         Private initializing As Boolean
         Private filterShown As Boolean
+        Private rebuilding As Boolean
         Private baseFilter As String
         Private appliedFilter As String
 
@@ -258,8 +259,8 @@ Namespace DevExpress.XtraGrid
             AddHandler grid.DataError, Sub(s, e) e.ThrowException = False
             AddHandler grid.ColumnHeaderMouseClick, AddressOf HeaderClicked
             AddHandler grid.Scroll, Sub() PlaceFilterBoxes()
-            AddHandler grid.ColumnWidthChanged, Sub() PlaceFilterBoxes()
-            AddHandler grid.ColumnDisplayIndexChanged, Sub() PlaceFilterBoxes()
+            AddHandler grid.ColumnWidthChanged, AddressOf ColumnMoved
+            AddHandler grid.ColumnDisplayIndexChanged, AddressOf ColumnMoved
         End Sub
 
         Public Property MenuManager As Object
@@ -316,7 +317,7 @@ Namespace DevExpress.XtraGrid
         Friend Sub ShowColumns()
             Dim cv As ColumnView = TryCast(view, ColumnView)
             If initializing OrElse cv Is Nothing Then Return
-            ReadBackColumns()
+            rebuilding = True
             grid.Columns.Clear()
             grid.AutoGenerateColumns = cv.Columns.Count = 0
             Dim fields As PropertyDescriptorCollection = If(TypeOf source Is ITypedList, CType(source, ITypedList).GetItemProperties(Nothing), Nothing)
@@ -332,6 +333,7 @@ Namespace DevExpress.XtraGrid
                 col.Tag = c
                 grid.Columns.Add(col)
             Next
+            rebuilding = False
             Dim gv As GridView = TryCast(view, GridView)
             groupPanel.Visible = gv IsNot Nothing AndAlso gv.OptionsView.ShowGroupPanel
             groupBy.Items.Clear()
@@ -348,6 +350,12 @@ Namespace DevExpress.XtraGrid
             Next
             PlaceFilterBoxes()
             ApplyFilter()
+        End Sub
+
+        Private Sub ColumnMoved(sender As Object, e As DataGridViewColumnEventArgs)
+            If rebuilding Then Return
+            ReadBackColumns()
+            PlaceFilterBoxes()
         End Sub
 
         ''' <summary>Takes the user's column order and widths from the grid back into the view's columns.</summary>

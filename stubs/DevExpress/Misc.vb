@@ -1,10 +1,44 @@
 ' Stand-in for DevExpress WinForms: shared enums, super tooltips, look and feel, skins,
 ' the splash screen manager and XtraTab tabs, built plainly over System.Windows.Forms.
+Imports System.Collections.ObjectModel
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
 
 Namespace DevExpress.Utils
+    ''' <summary>A list that tells its owner when it changes.</summary>
+    Public Class ItemCollection(Of T)
+        Inherits Collection(Of T)
+
+        Friend Changed As Action
+
+        Public Sub AddRange(items As IEnumerable(Of T))
+            For Each i As T In items
+                Add(i)
+            Next
+        End Sub
+
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
+            MyBase.InsertItem(index, item)
+            If Changed IsNot Nothing Then Changed()
+        End Sub
+
+        Protected Overrides Sub RemoveItem(index As Integer)
+            MyBase.RemoveItem(index)
+            If Changed IsNot Nothing Then Changed()
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            If Changed IsNot Nothing Then Changed()
+        End Sub
+
+        Protected Overrides Sub SetItem(index As Integer, item As T)
+            MyBase.SetItem(index, item)
+            If Changed IsNot Nothing Then Changed()
+        End Sub
+    End Class
+
     Public Enum DefaultBoolean
         [True]
         [False]
