@@ -23,10 +23,7 @@ Partial Class frmMainAssets
     ''' </summary>
     Private Sub SaveAll()
         Try
-            Me.Validate()
-            For Each bs In New BindingSource() {bsAssets, bsAssemblies, bsAttachments, bsLinks, bsSpecial, bsEquipLog}
-                bs.EndEdit()
-            Next
+            EndEdits()
             With EvvaRixDataSet
                 taEquipLog.Update(.EquipLog.Select("", "", DataViewRowState.Deleted))
                 taSpecial.Update(.Special.Select("", "", DataViewRowState.Deleted))
@@ -44,6 +41,14 @@ Partial Class frmMainAssets
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Save Changes", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
+    End Sub
+
+    ''' <summary>Validates the form and ends the edit of every binding source.</summary>
+    Private Sub EndEdits()
+        Me.Validate()
+        For Each bs In New BindingSource() {bsAssets, bsAssemblies, bsAttachments, bsLinks, bsSpecial, bsEquipLog}
+            bs.EndEdit()
+        Next
     End Sub
 
     ''' <summary>Lets the user pick an item of a quick list; returns Nothing on Cancel.</summary>

@@ -8,10 +8,7 @@ Partial Class frmMainAssets
 #Region " Records "
     ''' <summary>Offers to save pending changes (Yes saves); False when the user cancels.</summary>
     Private Function OfferSave(ByVal title As String) As Boolean
-        Me.Validate()
-        For Each bs In New BindingSource() {bsAssets, bsAssemblies, bsAttachments, bsLinks, bsSpecial, bsEquipLog}
-            bs.EndEdit()
-        Next
+        EndEdits()
         If Not EvvaRixDataSet.HasChanges Then Return True
         Select Case MessageBox.Show("Do you want to save your changes first?", title, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
             Case DialogResult.Yes : SaveAll()

@@ -43,6 +43,7 @@ Namespace SSTPreview
                     frm.Controls.Add(txt)
                     frm.Controls.Add(btn)
                     frm.CancelButton = btn
+                    frm.ActiveControl = btn
                     frm.ShowDialog()
                 End Using
                 Return True
