@@ -220,41 +220,33 @@ Partial Class frmMainAssets
         EndRowEdit(drv, bsAssets)
     End Sub
 
-    Private Sub btnVendor_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnVendor.Click
+    ''' <summary>Picks a record of the kind into the asset's ID column and, given one, its name column.</summary>
+    Private Function PickIntoAsset(ByVal kind As String, ByVal idColumn As String, ByVal nameColumn As String) As Boolean
         Dim drv As DataRowView = CurAsset()
         Dim id As Guid, name As String = ""
-        If drv Is Nothing OrElse Not PickRecord("Vendors", id, name) Then Exit Sub
-        drv.Item("VendorID") = id
-        drv.Item("VendorName") = name
+        If drv Is Nothing OrElse Not PickRecord(kind, id, name) Then Return False
+        drv.Item(idColumn) = id
+        If nameColumn IsNot Nothing Then drv.Item(nameColumn) = name
         EndRowEdit(drv, bsAssets)
+        Return True
+    End Function
+
+    Private Sub btnVendor_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnVendor.Click
+        PickIntoAsset("Vendors", "VendorID", "VendorName")
     End Sub
 
     Private Sub btnSafetyInstructions_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSafetyInstructions.Click
-        Dim drv As DataRowView = CurAsset()
-        Dim id As Guid, name As String = ""
-        If drv Is Nothing OrElse Not PickRecord("Instructions", id, name) Then Exit Sub
-        drv.Item("SafetyInsID") = id
-        EndRowEdit(drv, bsAssets)
-        txtSafetyIns.Text = modWorkFunctions.InstructionTitle(id)
+        If PickIntoAsset("Instructions", "SafetyInsID", Nothing) Then
+            txtSafetyIns.Text = modWorkFunctions.InstructionTitle(CurAsset().Item("SafetyInsID"))
+        End If
     End Sub
 
     Private Sub btnPurchaseVendor_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnPurchaseVendor.Click
-        Dim drv As DataRowView = CurAsset()
-        Dim id As Guid, name As String = ""
-        If drv Is Nothing OrElse Not PickRecord("Vendors", id, name) Then Exit Sub
-        drv.Item("BuyVendorUID") = id
-        drv.Item("BuyVendor") = name
-        EndRowEdit(drv, bsAssets)
+        PickIntoAsset("Vendors", "BuyVendorUID", "BuyVendor")
     End Sub
 
     Private Sub btnSelectProperty_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSelectProperty.Click
-        Dim drv As DataRowView = CurAsset()
-        Dim id As Guid, name As String = ""
-        If drv Is Nothing OrElse Not PickRecord("Properties", id, name) Then Exit Sub
-        drv.Item("PropertyID") = id
-        drv.Item("PropertyName") = name
-        EndRowEdit(drv, bsAssets)
-        ShowProperty()
+        If PickIntoAsset("Properties", "PropertyID", "PropertyName") Then ShowProperty()
     End Sub
 
     Private Sub btnSelParentAsset_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSelParentAsset.Click
@@ -333,20 +325,29 @@ Partial Class frmMainAssets
     ''' <summary>Edits the current sub-assembly's group title and its ten field names in frmAssemblies.</summary>
     Private Sub btnSetAssemblyFields_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSetAssemblyFields.Click
         Dim drv As DataRowView = CurAssembly()
-        If drv Is Nothing Then Exit Sub
+        If drv IsNot Nothing Then EditFieldNames(drv, bsAssemblies, "GroupTitle", "Field", Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Edits a row's group title and its ten field names (titleColumn, fieldPrefix 1 to 10) in
+    ''' frmAssemblies, captioned as given (or as designed), and writes them back on OK.
+    ''' </summary>
+    Private Sub EditFieldNames(ByVal drv As DataRowView, ByVal bs As BindingSource, ByVal titleColumn As String,
+                               ByVal fieldPrefix As String, ByVal caption As String)
         Using frm As New frmAssemblies
             Dim fields() As TextEdit = {frm.txtUser1, frm.txtUser2, frm.txtUser3, frm.txtUser4, frm.txtUser5,
                 frm.txtUser6, frm.txtUser7, frm.txtUser8, frm.txtUser9, frm.txtUser10}
-            frm.txtGroupTitle.Text = drv.Item("GroupTitle").ToString
+            If caption IsNot Nothing Then frm.Text = caption
+            frm.txtGroupTitle.Text = drv.Item(titleColumn).ToString
             For i As Integer = 0 To 9
-                fields(i).Text = drv.Item("Field" & (i + 1)).ToString
+                fields(i).Text = drv.Item(fieldPrefix & (i + 1)).ToString
             Next
             If frm.ShowDialog() <> DialogResult.OK Then Exit Sub
-            drv.Item("GroupTitle") = frm.txtGroupTitle.Text
+            drv.Item(titleColumn) = frm.txtGroupTitle.Text
             For i As Integer = 0 To 9
-                drv.Item("Field" & (i + 1)) = fields(i).Text
+                drv.Item(fieldPrefix & (i + 1)) = fields(i).Text
             Next
-            EndRowEdit(drv, bsAssemblies)
+            EndRowEdit(drv, bs)
         End Using
     End Sub
 

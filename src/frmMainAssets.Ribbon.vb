@@ -186,21 +186,7 @@ Partial Class frmMainAssets
                                MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then AppendSpecial()
             Exit Sub
         End If
-        Using frm As New frmAssemblies
-            Dim titles() As DevExpress.XtraEditors.TextEdit = {frm.txtUser1, frm.txtUser2, frm.txtUser3, frm.txtUser4, frm.txtUser5,
-                frm.txtUser6, frm.txtUser7, frm.txtUser8, frm.txtUser9, frm.txtUser10}
-            frm.Text = "Special Fields"
-            frm.txtGroupTitle.Text = drv.Item("GroupName").ToString
-            For i As Integer = 0 To 9
-                titles(i).Text = drv.Item("Title" & (i + 1)).ToString
-            Next
-            If frm.ShowDialog() <> DialogResult.OK Then Exit Sub
-            drv.Item("GroupName") = frm.txtGroupTitle.Text
-            For i As Integer = 0 To 9
-                drv.Item("Title" & (i + 1)) = titles(i).Text
-            Next
-            EndRowEdit(drv, bsSpecial)
-        End Using
+        EditFieldNames(drv, bsSpecial, "GroupName", "Title", "Special Fields")
     End Sub
 
     Private Sub txtUser_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles txtUser1.Enter, txtUser2.Enter, txtUser3.Enter, txtUser4.Enter, txtUser5.Enter, txtUser6.Enter, txtUser7.Enter, txtUser8.Enter
