@@ -9,12 +9,6 @@ Public Class MainFormHandlerTests
     ''' <summary>The text of the last message box answered through Reply.</summary>
     Private lastMessage As String
 
-    Private Function Open(ByVal asset As Guid) As frmMainAssets
-        Dim form As frmMainAssets = Ui.OpenMain()
-        form.bsAssets.Position = form.bsAssets.Find("EquipID", asset)
-        Return form
-    End Function
-
     Private Function Cur(ByVal bs As BindingSource) As DataRowView
         Return CType(bs.Current, DataRowView)
     End Function
@@ -43,26 +37,12 @@ Public Class MainFormHandlerTests
         Click(Ui.Find(Of Button)(edit, Function(b) TypeOf b.Tag Is Controls.EditorButton))
     End Sub
 
-    ''' <summary>Clicks a navigator's button by its glyph: "+" Append, "-" Remove, "ok" End Edit.</summary>
-    Private Sub Nav(ByVal navigator As DataNavigator, ByVal glyph As String)
-        Dim strip As ToolStrip = Ui.Find(Of ToolStrip)(navigator, Function(t) True)
-        Dim item As ToolStripItem = strip.Items.Cast(Of ToolStripItem).First(Function(i) i.Text = glyph)
-        Assert.True(strip.Visible AndAlso item.Enabled, navigator.Name & " " & glyph & " cannot be clicked")
-        item.PerformClick()
-        Application.DoEvents()
-    End Sub
-
     ''' <summary>Clicks a link of the navigation bar by its caption.</summary>
     Private Sub NavLink(ByVal form As frmMainAssets, ByVal caption As String)
         Dim link As LinkLabel = Ui.Find(Of LinkLabel)(form.ngFilters, Function(l) l.Text = caption)
         GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
             Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
         Application.DoEvents()
-    End Sub
-
-    ''' <summary>Types text into an editor's box.</summary>
-    Private Sub Type(ByVal edit As Control, ByVal text As String)
-        Ui.Find(Of TextBox)(edit, Function(t) True).Text = text
     End Sub
 
     ''' <summary>Answers the next message box with this caption with the button, keeping its text in lastMessage.</summary>
@@ -114,7 +94,7 @@ Public Class MainFormHandlerTests
         Dim asset As Guid = TestDb.AddAsset("Manage Asset")
         AddAssembly(asset, "Manage Mast")
         Dim word As String = Tag()
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             Dim buttons() As Button = {form.btnManufacturer, form.btnClassification, form.btnAccount, form.btnLocation,
                 form.btnBuilding, form.btnRoom, form.btnLeaseCompany, form.btnSpecial}
             Dim combos() As ComboBoxEdit = {form.cboManufacturer, form.cboClassification, form.cboAccount, form.cboLocation,
@@ -148,7 +128,7 @@ Public Class MainFormHandlerTests
         TestDb.Exec(TestDb.Main, "INSERT INTO Vendors (VendorID, Name) VALUES (@id, @n)", "@id", vendor, "@n", "Vera " & word)
         TestDb.Exec(TestDb.Work, "INSERT INTO Instructions (InstructID, Title) VALUES (@id, @n)", "@id", instruction, "@n", "Lockout " & word)
         TestDb.Exec(TestDb.Main, "INSERT INTO Properties (UniqueID, Description, City) VALUES (@id, @n, 'Springfield')", "@id", prop, "@n", "Plant " & word)
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             Show(form, form.tabDetails)
             Ui.PickInLookup("Erin " & word)
             Click(form.btnMechanic)
@@ -197,16 +177,16 @@ Public Class MainFormHandlerTests
         TestDb.AddAsset("Ref Same Stem", "REFPUMP7")
         AddAssembly(asset, "Gear box 9")
         AddAssembly(TestDb.AddAsset("Ref Other Owner"), "Other gear", "GEARBOX9")
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             Show(form, form.tabDetails)
             Reply("Check Reference")
             Click(form.btnCheckReference)
             Assert.Contains("no reference", lastMessage)
-            Type(form.txtReference, "taken" & word)
+            Ui.TypeInto(form.txtReference, "taken" & word)
             Reply("Check Reference")
             Click(form.btnCheckReference)
             Assert.Contains("already used", lastMessage)
-            Type(form.txtReference, "FREE" & word)
+            Ui.TypeInto(form.txtReference, "FREE" & word)
             Reply("Check Reference")
             Click(form.btnCheckReference)
             Assert.Contains("is unique", lastMessage)
@@ -215,7 +195,7 @@ Public Class MainFormHandlerTests
             Assert.Equal("REFPUMP7-2", form.txtReference.Text)
 
             Show(form, form.tabSubs)
-            Type(form.txtChildReference, "gearbox9")
+            Ui.TypeInto(form.txtChildReference, "gearbox9")
             Reply("Check Reference")
             Click(form.btnCheckChildReference)
             Assert.Contains("already used", lastMessage)
@@ -224,7 +204,7 @@ Public Class MainFormHandlerTests
             Reply("Check Reference")
             Click(form.btnCheckChildReference)
             Assert.Contains("is unique", lastMessage)
-            Type(form.txtChildDescription, "")
+            Ui.TypeInto(form.txtChildDescription, "")
             Reply("Auto Reference")
             Click(form.btnAutoChildReference)
             Assert.Contains("description", lastMessage)
@@ -235,14 +215,14 @@ Public Class MainFormHandlerTests
     Public Sub SetupFieldsEditsTheSubAssemblyFieldNamesInTheAssembliesDialog()
         Dim asset As Guid = TestDb.AddAsset("Fields Asset")
         AddAssembly(asset, "Fields Motor")
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             Show(form, form.tabSubs)
             Dim shown As String = Nothing
             Ui.Answer("Sub-Assemblies", Sub(f)
                                             Dim dlg As frmAssemblies = CType(f, frmAssemblies)
                                             shown = dlg.txtGroupTitle.Text & "|" & dlg.txtUser1.Text
-                                            Type(dlg.txtGroupTitle, "Drive Data")
-                                            Type(dlg.txtUser10, "Belt Size")
+                                            Ui.TypeInto(dlg.txtGroupTitle, "Drive Data")
+                                            Ui.TypeInto(dlg.txtUser10, "Belt Size")
                                             Ui.Press(f, "btnOK")
                                         End Sub)
             Click(form.btnSetAssemblyFields)
@@ -251,7 +231,7 @@ Public Class MainFormHandlerTests
             Assert.Equal("HP", Cur(form.bsAssemblies)("Field1"))
             Assert.Equal("Belt Size", Cur(form.bsAssemblies)("Field10"))
             Ui.Answer("Sub-Assemblies", Sub(f)
-                                            Type(CType(f, frmAssemblies).txtGroupTitle, "Not Kept")
+                                            Ui.TypeInto(CType(f, frmAssemblies).txtGroupTitle, "Not Kept")
                                             Ui.Press(f, "btnCancel")
                                         End Sub)
             Click(form.btnSetAssemblyFields)
@@ -268,7 +248,7 @@ Public Class MainFormHandlerTests
         TestDb.Exec(TestDb.Main, sql, "@t", 1, "@p", Today.AddYears(-5), "@d", Nothing, "@id", declining)
         Dim undated As Guid = TestDb.AddAsset("Appraise Undated")
         TestDb.Exec(TestDb.Main, sql, "@t", 0, "@p", Nothing, "@d", Nothing, "@id", undated)
-        Using form = Open(straight)
+        Using form = Ui.OpenMain(straight)
             Show(form, form.tabOptions, form.grpAppraisal)
             Click(form.btnAppraisal)
             ' Half of the 9000 lost over ten years is gone after five.
@@ -294,14 +274,14 @@ Public Class MainFormHandlerTests
         Dim meter As Guid = TestDb.AddAsset("Barcode Meter")
         TestDb.Exec(TestDb.Main, "UPDATE Equipment SET UseMeter = 1 WHERE EquipID = @id", "@id", meter)
         Dim file As String = TempFile(".bmp")
-        Using form = Open(meter)
+        Using form = Ui.OpenMain(meter)
             form.bsAssets.Filter = "UseMeter = True"
             Show(form, form.tabLookup)
-            Type(form.txtBarcodeFind, "BC-" & word)
+            Ui.TypeInto(form.txtBarcodeFind, "BC-" & word)
             Click(form.btnBarcode)
             Assert.Equal(target, Cur(form.bsAssets)("EquipID"))
             Assert.True(String.IsNullOrEmpty(form.bsAssets.Filter))
-            Type(form.txtBarcodeFind, "NONE-" & word)
+            Ui.TypeInto(form.txtBarcodeFind, "NONE-" & word)
             Reply("Find Asset")
             Click(form.btnBarcode)
             Assert.Contains("NONE-" & word, lastMessage)
@@ -333,7 +313,7 @@ Public Class MainFormHandlerTests
         Using bmp As New Bitmap(17, 11)
             bmp.Save(source, Imaging.ImageFormat.Png)
         End Using
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             Show(form, form.tabOptions, form.tabImage)
             Reply("Open Picture")
             Click(form.btnOpenPicture)
@@ -364,7 +344,7 @@ Public Class MainFormHandlerTests
         TestDb.Exec(TestDb.Main, "INSERT INTO Attachments (AttachID, ParentID, Link) VALUES (@id, @a, '/no/such/manual.pdf')", "@id", Guid.NewGuid, "@a", asset)
         Dim file As String = TempFile(".txt")
         IO.File.WriteAllText(file, "manual")
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             Show(form, form.tabOptions, form.layTabAttachments)
             Reply("Open Link")
             Click(form.btnOpenAttachment)
@@ -384,7 +364,7 @@ Public Class MainFormHandlerTests
         TestDb.Exec(TestDb.Main, "UPDATE Equipment SET UseMeter = 1, ParentUID = @p WHERE EquipID = @id", "@p", parent, "@id", child)
         TestDb.Exec(TestDb.Main, "INSERT INTO Rec_Links (LinkID, ParentID, ChildID, Description) VALUES (@id, @p, @c, 'Open Linked')",
                     "@id", Guid.NewGuid, "@p", child, "@c", linked)
-        Using form = Open(child)
+        Using form = Ui.OpenMain(child)
             form.bsAssets.Filter = "UseMeter = True"
             Show(form, form.tabOptions, form.tabLinks)
             Click(form.btnOpenLinkedAsset)
@@ -404,10 +384,10 @@ Public Class MainFormHandlerTests
         Dim asset As Guid = TestDb.AddAsset("History Asset")
         Dim log As Guid = Guid.NewGuid
         TestDb.Exec(TestDb.Main, "INSERT INTO EquipLog (LogID, EquipID, Entry, Date) VALUES (@id, @a, 'Oil change', @d)", "@id", log, "@a", asset, "@d", Today)
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             Show(form, form.tabHistory)
             Ui.Answer("Edit History", Sub(f)
-                                          Type(CType(f, frmAssetHistory).txtLogTitle, "Oil and filter change")
+                                          Ui.TypeInto(CType(f, frmAssetHistory).txtLogTitle, "Oil and filter change")
                                           Ui.Press(f, "btnAccept")
                                       End Sub)
             Click(form.btnEditHistory)
@@ -423,22 +403,22 @@ Public Class MainFormHandlerTests
         Dim word As String = Tag()
         Using form = Ui.OpenMain()
             form.rbAddRecord.PerformClick(Nothing)
-            Type(form.txtDescription, "Nav New Asset " & word)
+            Ui.TypeInto(form.txtDescription, "Nav New Asset " & word)
             Dim asset As Guid = Cur(form.bsAssets)("EquipID")
             Show(form, form.tabSubs)
-            Nav(form.dataAssemblies, "+")
+            Ui.ClickNavigator(form.dataAssemblies, "+")
             Assert.Equal(asset, Cur(form.bsAssemblies)("AssetID"))
             Assert.Equal("New Sub-Assembly", Cur(form.bsAssemblies)("Description"))
             Assert.Equal("Sub-Field 10", Cur(form.bsAssemblies)("Field10"))
-            Nav(form.dataAssemblies, "ok")
+            Ui.ClickNavigator(form.dataAssemblies, "ok")
             Assert.Equal(1, Count("SELECT COUNT(*) FROM Equipment WHERE EquipID = @id", "@id", asset))
             Assert.Equal(1, Count("SELECT COUNT(*) FROM Assemblies WHERE AssetID = @id AND InService = 1 AND GroupTitle = 'Assemby Information'", "@id", asset))
             Reply("WARNING", "No")
-            Nav(form.dataAssemblies, "-")
+            Ui.ClickNavigator(form.dataAssemblies, "-")
             Assert.Contains("New Sub-Assembly", lastMessage)
             Assert.Equal(1, form.bsAssemblies.Count)
             Reply("WARNING", "Yes")
-            Nav(form.dataAssemblies, "-")
+            Ui.ClickNavigator(form.dataAssemblies, "-")
             Assert.Equal(0, form.bsAssemblies.Count)
             Assert.Equal(0, Count("SELECT COUNT(*) FROM Assemblies WHERE AssetID = @id", "@id", asset))
         End Using
@@ -449,19 +429,19 @@ Public Class MainFormHandlerTests
         Dim asset As Guid = TestDb.AddAsset("Nav Attach Asset")
         Dim file As String = TempFile(".pdf")
         IO.File.WriteAllText(file, "drawing")
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             Show(form, form.tabOptions, form.layTabAttachments)
             Ui.Answer("Add Attachment", Sub(f) Ui.Press(f, "Cancel"))
-            Nav(form.dataAttachments, "+")
+            Ui.ClickNavigator(form.dataAttachments, "+")
             Assert.Equal(0, form.bsAttachments.Count)
             AnswerFile("Add Attachment", file, "Open")
-            Nav(form.dataAttachments, "+")
+            Ui.ClickNavigator(form.dataAttachments, "+")
             Assert.Equal(file, Cur(form.bsAttachments)("Link"))
             Assert.Equal(IO.Path.GetFileName(file), Cur(form.bsAttachments)("Description"))
-            Nav(form.dataAttachments, "ok")
+            Ui.ClickNavigator(form.dataAttachments, "ok")
             Assert.Equal(1, Count("SELECT COUNT(*) FROM Attachments WHERE ParentID = @id AND Link = @l", "@id", asset, "@l", file))
             Reply("WARNING", "Yes")
-            Nav(form.dataAttachments, "-")
+            Ui.ClickNavigator(form.dataAttachments, "-")
             Assert.Equal(0, Count("SELECT COUNT(*) FROM Attachments WHERE ParentID = @id", "@id", asset))
         End Using
     End Sub
@@ -469,21 +449,21 @@ Public Class MainFormHandlerTests
     <Fact>
     Public Sub HistoryNavigatorAddsThroughTheDialogSavesInlineEditsAndRemoves()
         Dim asset As Guid = TestDb.AddAsset("Nav History Asset")
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             Show(form, form.tabHistory)
             Ui.Answer("New Log Entry", Sub(f)
-                                           Type(CType(f, frmAssetHistory).txtLogTitle, "Belt replaced")
+                                           Ui.TypeInto(CType(f, frmAssetHistory).txtLogTitle, "Belt replaced")
                                            Ui.Press(f, "btnAccept")
                                        End Sub)
-            Nav(form.dataHistory, "+")
+            Ui.ClickNavigator(form.dataHistory, "+")
             Assert.Equal("Belt replaced", Cur(form.bsEquipLog)("Entry"))
             Dim log As Guid = Cur(form.bsEquipLog)("LogID")
             Assert.Equal(asset, TestDb.Scalar(TestDb.Main, "SELECT EquipID FROM EquipLog WHERE LogID = @id", "@id", log))
-            Type(form.memoHistoryDetails, "New V-belt fitted")
-            Nav(form.dataHistory, "ok")
+            Ui.TypeInto(form.memoHistoryDetails, "New V-belt fitted")
+            Ui.ClickNavigator(form.dataHistory, "ok")
             Assert.Equal("New V-belt fitted", TestDb.Scalar(TestDb.Main, "SELECT Details FROM EquipLog WHERE LogID = @id", "@id", log))
             Reply("WARNING", "Yes")
-            Nav(form.dataHistory, "-")
+            Ui.ClickNavigator(form.dataHistory, "-")
             Assert.Contains("Belt replaced", lastMessage)
             Assert.Equal(0, Count("SELECT COUNT(*) FROM EquipLog WHERE EquipID = @id", "@id", asset))
         End Using
@@ -494,21 +474,21 @@ Public Class MainFormHandlerTests
         Dim word As String = Tag()
         Dim asset As Guid = TestDb.AddAsset("Nav Link Asset " & word)
         Dim other As Guid = TestDb.AddAsset("Nav Link Other " & word)
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             Show(form, form.tabOptions, form.tabLinks)
             Ui.PickInLookup("Nav Link Asset " & word)
             Reply("Linked Assets")
-            Nav(form.dataLinked, "+")
+            Ui.ClickNavigator(form.dataLinked, "+")
             Assert.Contains("itself", lastMessage)
             Assert.Equal(0, form.bsLinks.Count)
             Ui.PickInLookup("Nav Link Other " & word)
-            Nav(form.dataLinked, "+")
+            Ui.ClickNavigator(form.dataLinked, "+")
             Assert.Equal(other, Cur(form.bsLinks)("ChildID"))
             Assert.Equal("Nav Link Other " & word, Cur(form.bsLinks)("Description"))
-            Nav(form.dataLinked, "ok")
+            Ui.ClickNavigator(form.dataLinked, "ok")
             Assert.Equal(1, Count("SELECT COUNT(*) FROM Rec_Links WHERE ParentID = @id AND ChildID = @c", "@id", asset, "@c", other))
             Reply("WARNING", "Yes")
-            Nav(form.dataLinked, "-")
+            Ui.ClickNavigator(form.dataLinked, "-")
             Assert.Equal(0, Count("SELECT COUNT(*) FROM Rec_Links WHERE ParentID = @id", "@id", asset))
         End Using
     End Sub
@@ -516,21 +496,21 @@ Public Class MainFormHandlerTests
     <Fact>
     Public Sub SpecialNavigatorAppendsOffersTheFieldNamesSavesAndRemoves()
         Dim asset As Guid = TestDb.AddAsset("Nav Special Asset")
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             Show(form, form.tabOptions)
             Reply("Special Field Names", "Yes")
             Ui.Answer("Special Fields", Sub(f)
-                                            Type(CType(f, frmAssemblies).txtUser1, "Paint Colour")
+                                            Ui.TypeInto(CType(f, frmAssemblies).txtUser1, "Paint Colour")
                                             Ui.Press(f, "btnOK")
                                         End Sub)
-            Nav(form.dataSpecial, "+")
+            Ui.ClickNavigator(form.dataSpecial, "+")
             Assert.Equal("Special Fields", Cur(form.bsSpecial)("GroupName"))
             Assert.Equal("Paint Colour", Cur(form.bsSpecial)("Title1"))
             Assert.Equal("User Field 10", Cur(form.bsSpecial)("Title10"))
-            Nav(form.dataSpecial, "ok")
+            Ui.ClickNavigator(form.dataSpecial, "ok")
             Assert.Equal(1, Count("SELECT COUNT(*) FROM Special WHERE ParentUID = @id AND Title1 = 'Paint Colour'", "@id", asset))
             Reply("WARNING", "Yes")
-            Nav(form.dataSpecial, "-")
+            Ui.ClickNavigator(form.dataSpecial, "-")
             Assert.Equal(0, Count("SELECT COUNT(*) FROM Special WHERE ParentUID = @id", "@id", asset))
         End Using
     End Sub
@@ -546,7 +526,7 @@ Public Class MainFormHandlerTests
                     "@v", Guid.NewGuid, "@s", Guid.NewGuid, "@id", asset)
         TestDb.Exec(TestDb.Main, "INSERT INTO Special (UniqueID, ParentUID, GroupName) VALUES (@id, @a, 'Special Fields')", "@id", Guid.NewGuid, "@a", asset)
         AddAssembly(asset, "Editor Mast")
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             Show(form, form.tabDetails)
             Ui.PickInLookup("Edna " & word)
             ClickEditorButton(form.txtAssignedTo)
@@ -587,7 +567,7 @@ Public Class MainFormHandlerTests
         Dim meter As Guid = TestDb.AddAsset("Link Meter " & word)
         TestDb.Exec(TestDb.Main, "UPDATE Equipment SET UseMeter = 1 WHERE EquipID = @id", "@id", meter)
         Dim plain As Guid = TestDb.AddAsset("Link Plain " & word)
-        Using form = Open(plain)
+        Using form = Ui.OpenMain(plain)
             Dim rows = Function() form.bsAssets.List.Cast(Of DataRowView).Select(Function(r) r("Description").ToString).ToList
             NavLink(form, "Uses Meters")
             Assert.Contains("Link Meter " & word, rows())

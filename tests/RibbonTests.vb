@@ -11,11 +11,6 @@ Public Class RibbonTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>Types text into an editor's box.</summary>
-    Private Sub Type(ByVal edit As Control, ByVal text As String)
-        Ui.Find(Of TextBox)(edit, Function(t) True).Text = text
-    End Sub
-
     ''' <summary>Answers the next message box whose caption contains caption with the button named answer.</summary>
     Private Sub Reply(ByVal caption As String, ByVal answer As String)
         Ui.Answer(caption, Sub(f) Ui.Press(f, answer))
@@ -40,12 +35,6 @@ Public Class RibbonTests
         Return pages
     End Function
 
-    Private Function Open(ByVal asset As Guid) As frmMainAssets
-        Dim form As frmMainAssets = Ui.OpenMain()
-        form.bsAssets.Position = form.bsAssets.Find("EquipID", asset)
-        Return form
-    End Function
-
     Private Function Cur(ByVal form As frmMainAssets) As DataRowView
         Return CType(form.bsAssets.Current, DataRowView)
     End Function
@@ -63,11 +52,11 @@ Public Class RibbonTests
             Assert.Equal("New Asset", form.lblCurrentRecord.Caption)
             Assert.Equal("New Asset", form.txtDescription.Text)
             Assert.Same(form.tabDetails, form.TabControl.SelectedTabPage)
-            Type(form.txtDescription, "Added First")
+            Ui.TypeInto(form.txtDescription, "Added First")
             Reply("Add New", "Yes")
             Click(form.rbAddRecord)
             Assert.Equal(1, CInt(TestDb.Scalar(TestDb.Main, "SELECT COUNT(*) FROM Equipment WHERE Description = 'Added First' AND InService = 1 AND MeterValue = 0")))
-            Type(form.txtDescription, "Added Second")
+            Ui.TypeInto(form.txtDescription, "Added Second")
             Click(form.rbDBPostChanges)
             Assert.Equal(1, CInt(TestDb.Scalar(TestDb.Main, "SELECT COUNT(*) FROM Equipment WHERE Description = 'Added Second' AND UseMeter = 0")))
             Assert.Equal("Added Second", form.lblCurrentRecord.Caption)
@@ -77,12 +66,12 @@ Public Class RibbonTests
     <Fact>
     Public Sub AnEditIsSavedOrCancelled()
         Dim asset As Guid = TestDb.AddAsset("Edit Me")
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             form.TabControl.SelectedTabPage = form.tabDetails
-            Type(form.txtModelNo, "M-100")
+            Ui.TypeInto(form.txtModelNo, "M-100")
             Click(form.rbSaveChanges)
             Assert.Equal("M-100", TestDb.Scalar(TestDb.Main, "SELECT ModelNo FROM Equipment WHERE EquipID = @id", "@id", asset))
-            Type(form.txtDescription, "Edit Me Not")
+            Ui.TypeInto(form.txtDescription, "Edit Me Not")
             Click(form.rbDBCancelChanges)
             Assert.Equal("Edit Me", Cur(form)("Description"))
             Assert.Equal("Edit Me", form.lblCurrentRecord.Caption)
@@ -103,7 +92,7 @@ Public Class RibbonTests
                          "INSERT INTO EquipLog (LogID, EquipID, Entry) VALUES (@new, @id, 'x')"}
             TestDb.Exec(TestDb.Main, insert, "@new", Guid.NewGuid, "@id", asset, "@o", other)
         Next
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             Reply("WARNING", "No")
             Click(form.rbDBDelete)
             Assert.Equal(1, Count("SELECT COUNT(*) FROM Equipment WHERE EquipID = @id", asset))
@@ -144,7 +133,7 @@ Public Class RibbonTests
         Dim source As Guid = TestDb.AddAsset("Copy Source", "CS-1")
         Dim target As Guid = TestDb.AddAsset("Copy Target", "CT-1")
         TestDb.Exec(TestDb.Main, "UPDATE Equipment SET ModelNo = 'CM-7', Notes = 'copied note' WHERE EquipID = @id", "@id", source)
-        Using form = Open(source)
+        Using form = Ui.OpenMain(source)
             Assert.False(form.rbPasteAsset.Enabled)
             Click(form.rbCopyAsset)
             form.bsAssets.Position = form.bsAssets.Find("EquipID", target)
@@ -163,7 +152,7 @@ Public Class RibbonTests
     Public Sub RefreshRereadsTheDataAndKeepsTheCurrentAsset()
         TestDb.AddAsset("Refresh Other")
         Dim asset As Guid = TestDb.AddAsset("Refresh Me")
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             TestDb.Exec(TestDb.Main, "UPDATE Equipment SET Description = 'Refreshed Me' WHERE EquipID = @id", "@id", asset)
             Click(form.rbRefreshData)
             Assert.Equal(asset, Cur(form)("EquipID"))
@@ -252,7 +241,7 @@ Public Class RibbonTests
     <Fact>
     Public Sub TheAssetRecordIsPreviewedPrintedAndQuickPrinted()
         Dim asset As Guid = TestDb.AddAsset("Record Report Pump", "RRP-1")
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             Assert.Contains("Record Report Pump", Preview(form.rbPrintPreview))
             Assert.Contains("RRP-1", Ui.Printed(Sub() Click(form.rbPrint)))
             Assert.Contains("RRP-1", Ui.Printed(Sub() Click(form.rbQuickPrint)))
@@ -265,7 +254,7 @@ Public Class RibbonTests
         TestDb.Exec(TestDb.Main, "INSERT INTO Assemblies (AssemblyID, AssetID, Description, InService, GroupTitle, Field1, Field2, Field3, Field4, " &
                     "Field5, Field6, Field7, Field8, Field9, Field10, Value1) VALUES (@id, @a, 'Hydraulic Ram', 1, 'Ram Info', 'Bore', 'F2', 'F3', 'F4', " &
                     "'F5', 'F6', 'F7', 'F8', 'F9', 'F10', '80 mm')", "@id", Guid.NewGuid, "@a", asset)
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             Assert.Contains("Hydraulic Ram", Preview(form.rbAssPreview))
             Assert.Contains("80 mm", Ui.Printed(Sub() Click(form.rbAssPrint)))
             Assert.Contains("80 mm", Ui.Printed(Sub() Click(form.rbAssQuickPrint)))
@@ -277,7 +266,7 @@ Public Class RibbonTests
         Dim meter As Guid = TestDb.AddAsset("Wizard Metered")
         TestDb.AddAsset("Wizard Unmetered")
         TestDb.Exec(TestDb.Main, "UPDATE Equipment SET UseMeter = 1 WHERE EquipID = @id", "@id", meter)
-        Using form = Open(meter)
+        Using form = Ui.OpenMain(meter)
             Click(form.rbFilterMeters)
             Dim pages As String = Preview(form.rbReportWizard)
             Assert.Contains("Wizard Metered", pages)
@@ -290,7 +279,7 @@ Public Class RibbonTests
         Dim asset As Guid = TestDb.AddAsset("Work Order Lathe")
         TestDb.Exec(TestDb.Work, "INSERT INTO WorkOrders (UniqueID, TaskID, Subject, AssetID, StartDate) VALUES (@id, 'WO-77', 'Realign', @a, '2024-02-03')",
                     "@id", Guid.NewGuid, "@a", asset)
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             Assert.Contains("WO-77", Preview(form.rbRptWorkOrders))
             Assert.Contains("WO-77", Preview(form.rbAssetWO))
         End Using
@@ -306,7 +295,7 @@ Public Class RibbonTests
         TestDb.Exec(TestDb.Main, "INSERT INTO Inventory (UniqueID, Description, PartNo) VALUES (@a, 'Paddle', 'P-1'), (@b, 'Gear Oil', 'G-1')", "@a", partA, "@b", partB)
         TestDb.Exec(TestDb.Main, "INSERT INTO Asset_Parts (SubID, AssetID, PartID, QtyNeed) VALUES (@s1, @a, @p1, 2), (@s2, @b, @p2, 1)",
                     "@s1", Guid.NewGuid, "@a", asset, "@p1", partA, "@s2", Guid.NewGuid, "@b", assembly, "@p2", partB)
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             Dim pages As String = Preview(form.rbRptAssetMaterials)
             Assert.Contains("Paddle", pages)
             Assert.DoesNotContain("Gear Oil", pages)
@@ -319,7 +308,7 @@ Public Class RibbonTests
         Dim asset As Guid = TestDb.AddAsset("History Boiler")
         TestDb.Exec(TestDb.Main, "INSERT INTO EquipLog (LogID, EquipID, Entry, Details, Date) VALUES (@id, @a, 'Descaled', 'All tubes', '2024-04-05')",
                     "@id", Guid.NewGuid, "@a", asset)
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             AllDates()
             Assert.Contains("Descaled", Preview(form.rbRptPrintHistory))
         End Using
@@ -332,7 +321,7 @@ Public Class RibbonTests
         Dim prop As Guid = Guid.NewGuid
         TestDb.Exec(TestDb.Main, "INSERT INTO Properties (UniqueID, Description, City) VALUES (@id, 'North Plant', 'Springfield')", "@id", prop)
         TestDb.Exec(TestDb.Main, "UPDATE Equipment SET PropertyID = @p WHERE EquipID = @id", "@p", prop, "@id", asset)
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             Assert.Contains("Springfield", Preview(form.rbPrintProperty))
             form.bsAssets.Position = form.bsAssets.Find("EquipID", bare)
             Dim message As String = Nothing
@@ -354,7 +343,7 @@ Public Class RibbonTests
             TestDb.Exec(TestDb.Work, "INSERT INTO WorkOrders (UniqueID, TaskID, AssetID, CompletionDate) VALUES (@id, 'PM', @a, @d)", "@id", wo, "@a", asset, "@d", done)
             TestDb.Exec(TestDb.Work, "INSERT INTO WOParts (UniqueID, WorkID, PartID, Description) VALUES (@id, @w, @p, 'Fan Belt')", "@id", Guid.NewGuid, "@w", wo, "@p", part)
         Next
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             Dim pages As String = Preview(form.rbRptPredictive)
             Assert.Contains("Fan Belt", pages)
             Assert.Contains("60.0", pages)
@@ -365,7 +354,7 @@ Public Class RibbonTests
     Public Sub TheMeterCollectionSheetListsTheMeteredAssets()
         Dim asset As Guid = TestDb.AddAsset("Collection Truck")
         TestDb.Exec(TestDb.Main, "UPDATE Equipment SET UseMeter = 1, MeterValue = 4321 WHERE EquipID = @id", "@id", asset)
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             Dim pages As String = Preview(form.rbMeterCollection)
             Assert.Contains("Collection Truck", pages)
             Assert.Contains("4,321.0", pages)
@@ -381,7 +370,7 @@ Public Class RibbonTests
             TestDb.Exec(TestDb.Main, "INSERT INTO FuelUsage (UniqueID, AssetUID, Date, UnitsPurchased, Cost, Meter) VALUES (@id, @a, @d, 10, 20, 100)",
                         "@id", Guid.NewGuid, "@a", fuel(0), "@d", fuel(1))
         Next
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             AllDates()
             Reply("Fuel Usage Report", "OK")
             Dim pages As String = Preview(form.rbRptFuelCurrent)
@@ -408,7 +397,7 @@ Public Class RibbonTests
             TestDb.Exec(TestDb.Main, "INSERT INTO TripLog (UniqueID, AssetUID, TripStart, TotalMile, Purpose) VALUES (@id, @a, '2024-07-01', 12, @p)",
                         "@id", Guid.NewGuid, "@a", trip(0), "@p", trip(1))
         Next
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             AllDates()
             Reply("Trip Report", "Yes")
             Reply("Trip Usage Report", "OK")
@@ -430,7 +419,7 @@ Public Class RibbonTests
     Public Sub TheNotesItemsEditTheAssetAndAssemblyNotes()
         Dim asset As Guid = TestDb.AddAsset("Notes Compressor")
         TestDb.Exec(TestDb.Main, "INSERT INTO Assemblies (AssemblyID, AssetID, Description, Notes) VALUES (@id, @a, 'Notes Tank', 'old')", "@id", Guid.NewGuid, "@a", asset)
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             Ui.Answer("Asset Notes", Sub(f)
                                          Ui.Find(Of TextBox)(f, Function(t) t.Name = "txtText").Text = "Drain daily"
                                          Ui.Press(f, "btnOK")
@@ -459,7 +448,7 @@ Public Class RibbonTests
         TestDb.Exec(TestDb.Main, "INSERT INTO Assemblies (AssemblyID, AssetID, Description) VALUES (@id, @a, 'Bill Drive')", "@id", assembly, "@a", asset)
         TestDb.Exec(TestDb.Main, "INSERT INTO Inventory (UniqueID, Description) VALUES (@id, 'Roller')", "@id", part)
         TestDb.Exec(TestDb.Main, "INSERT INTO Asset_Parts (SubID, AssetID, PartID, QtyNeed) VALUES (@id, @a, @p, 4)", "@id", Guid.NewGuid, "@a", asset, "@p", part)
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             For Each item In {form.rbBillofMaterials, form.rbMaterials_SubAssemblies}
                 Dim shown As String = Nothing
                 Dim parts As Integer = -1
@@ -481,8 +470,8 @@ Public Class RibbonTests
         Ui.Answer("Special Fields", Sub(f)
                                         Dim dlg As frmAssemblies = CType(f, frmAssemblies)
                                         before = dlg.txtUser1.Text
-                                        Type(dlg.txtGroupTitle, group)
-                                        Type(dlg.txtUser1, first)
+                                        Ui.TypeInto(dlg.txtGroupTitle, group)
+                                        Ui.TypeInto(dlg.txtUser1, first)
                                         Ui.Press(f, "btnOK")
                                     End Sub)
         Return Function() before
@@ -493,7 +482,7 @@ Public Class RibbonTests
         Dim asset As Guid = TestDb.AddAsset("Fields Boiler")
         Dim bare As Guid = TestDb.AddAsset("Fields Bare")
         TestDb.Exec(TestDb.Main, "INSERT INTO Special (UniqueID, ParentUID, GroupName, Title1) VALUES (@id, @a, 'Special Fields', 'User Field 1')", "@id", Guid.NewGuid, "@a", asset)
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             Dim before = NameFields("Boiler Data", "Pressure")
             Click(form.rbCurrentFields)
             Assert.Equal("User Field 1", before())
@@ -517,7 +506,7 @@ Public Class RibbonTests
     <Fact>
     Public Sub SpecialListsManagesTheListOfTheLastSpecialField()
         Dim asset As Guid = TestDb.AddAsset("Lists Asset")
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             form.TabControl.SelectedTabPage = form.tabOptions
             form.ActiveControl = form.txtUser3
             Ui.Answer("Lookup", Sub(f)
@@ -538,7 +527,7 @@ Public Class RibbonTests
         TestDb.Exec(TestDb.Main, "INSERT INTO Vendors (VendorID, Name) VALUES (@id, 'Pump Supply Co')", "@id", vendor)
         TestDb.Exec(TestDb.Work, "INSERT INTO Instructions (InstructID, Title) VALUES (@id, 'Lockout Pump')", "@id", instruction)
         TestDb.Exec(TestDb.Main, "INSERT INTO Properties (UniqueID, Description) VALUES (@id, 'Pump House')", "@id", prop)
-        Using form = Open(asset)
+        Using form = Ui.OpenMain(asset)
             Ui.PickInLookup("Pump Supply Co")
             Click(form.rbVendorAssignment)
             Ui.PickInLookup("Lockout Pump")

@@ -13,6 +13,18 @@ Module Ui
         Return form
     End Function
 
+    ''' <summary>Opens frmMainAssets as the start does, on the given asset.</summary>
+    Public Function OpenMain(ByVal asset As Guid) As frmMainAssets
+        Dim form As frmMainAssets = OpenMain()
+        form.bsAssets.Position = form.bsAssets.Find("EquipID", asset)
+        Return form
+    End Function
+
+    ''' <summary>Types text into an editor's box.</summary>
+    Public Sub TypeInto(ByVal edit As Control, ByVal text As String)
+        Find(Of TextBox)(edit, Function(t) True).Text = text
+    End Sub
+
     ''' <summary>
     ''' Arranges for the next dialog whose Text contains textPart to be answered by answer once it
     ''' is open (message boxes too: their Text is the caption); run the action that opens it after
@@ -44,9 +56,16 @@ Module Ui
         Find(Of Button)(form, Function(b) b.Name = button OrElse b.Text.Replace("&", "") = button).PerformClick()
     End Sub
 
-    ''' <summary>Clicks the navigator's button that shows the given glyph (+, -, ok, x, |<, <, >, >|).</summary>
+    ''' <summary>
+    ''' Clicks the navigator's button that shows the given glyph (+ Append, - Remove, ok End Edit,
+    ''' x Cancel Edit, |< < > >| moves), which must be showing and enabled.
+    ''' </summary>
     Public Sub ClickNavigator(ByVal navigator As Control, ByVal glyph As String)
-        Find(Of ToolStrip)(navigator, Function(s) True).Items.Cast(Of ToolStripItem).First(Function(i) i.Text = glyph).PerformClick()
+        Dim strip As ToolStrip = Find(Of ToolStrip)(navigator, Function(t) True)
+        Dim item As ToolStripItem = strip.Items.Cast(Of ToolStripItem).First(Function(i) i.Text = glyph)
+        Assert.True(strip.Visible AndAlso item.Enabled, navigator.Name & " " & glyph & " cannot be clicked")
+        item.PerformClick()
+        Application.DoEvents()
     End Sub
 
     ''' <summary>The first control of type T on the form that matches.</summary>
