@@ -6,9 +6,6 @@ Imports JaltaVan
 <Collection("Database")>
 Public Class MainFormHandlerTests
 
-    ''' <summary>The text of the last message box answered through Reply.</summary>
-    Private lastMessage As String
-
     Private Function Cur(ByVal bs As BindingSource) As DataRowView
         Return CType(bs.Current, DataRowView)
     End Function
@@ -43,14 +40,6 @@ Public Class MainFormHandlerTests
         GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
             Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
         Application.DoEvents()
-    End Sub
-
-    ''' <summary>Answers the next message box with this caption with the button, keeping its text in lastMessage.</summary>
-    Private Sub Reply(ByVal caption As String, Optional ByVal answer As String = "OK")
-        Ui.Answer(caption, Sub(f)
-                               lastMessage = Ui.MessageText(f)
-                               Ui.Press(f, answer)
-                           End Sub)
     End Sub
 
     ''' <summary>Answers the next quick-list lookup by typing a new item.</summary>
@@ -157,9 +146,9 @@ Public Class MainFormHandlerTests
 
             Show(form, form.tabOptions, form.tabLinks)
             Ui.PickInLookup("Lookup Asset " & word)
-            Reply("Parent Asset")
+            Ui.Reply("Parent Asset")
             Click(form.btnSelParentAsset)
-            Assert.Contains("own parent", lastMessage)
+            Assert.Contains("own parent", Ui.LastMessage)
             Assert.True(IsDBNull(Cur(form.bsAssets)("ParentUID")))
             Ui.PickInLookup("Lookup Parent " & word)
             Click(form.btnSelParentAsset)
@@ -179,35 +168,35 @@ Public Class MainFormHandlerTests
         AddAssembly(TestDb.AddAsset("Ref Other Owner"), "Other gear", "GEARBOX9")
         Using form = Ui.OpenMain(asset)
             Show(form, form.tabDetails)
-            Reply("Check Reference")
+            Ui.Reply("Check Reference")
             Click(form.btnCheckReference)
-            Assert.Contains("no reference", lastMessage)
+            Assert.Contains("no reference", Ui.LastMessage)
             Ui.TypeInto(form.txtReference, "taken" & word)
-            Reply("Check Reference")
+            Ui.Reply("Check Reference")
             Click(form.btnCheckReference)
-            Assert.Contains("already used", lastMessage)
+            Assert.Contains("already used", Ui.LastMessage)
             Ui.TypeInto(form.txtReference, "FREE" & word)
-            Reply("Check Reference")
+            Ui.Reply("Check Reference")
             Click(form.btnCheckReference)
-            Assert.Contains("is unique", lastMessage)
+            Assert.Contains("is unique", Ui.LastMessage)
             Click(form.btnAutoReference)
             Assert.Equal("REFPUMP7-2", Cur(form.bsAssets)("Reference"))
             Assert.Equal("REFPUMP7-2", form.txtReference.Text)
 
             Show(form, form.tabSubs)
             Ui.TypeInto(form.txtChildReference, "gearbox9")
-            Reply("Check Reference")
+            Ui.Reply("Check Reference")
             Click(form.btnCheckChildReference)
-            Assert.Contains("already used", lastMessage)
+            Assert.Contains("already used", Ui.LastMessage)
             Click(form.btnAutoChildReference)
             Assert.Equal("GEARBOX9-2", Cur(form.bsAssemblies)("Reference"))
-            Reply("Check Reference")
+            Ui.Reply("Check Reference")
             Click(form.btnCheckChildReference)
-            Assert.Contains("is unique", lastMessage)
+            Assert.Contains("is unique", Ui.LastMessage)
             Ui.TypeInto(form.txtChildDescription, "")
-            Reply("Auto Reference")
+            Ui.Reply("Auto Reference")
             Click(form.btnAutoChildReference)
-            Assert.Contains("description", lastMessage)
+            Assert.Contains("description", Ui.LastMessage)
         End Using
     End Sub
 
@@ -259,9 +248,9 @@ Public Class MainFormHandlerTests
             Assert.InRange(CDbl(Cur(form.bsAssets)("AppraisedValue")), 3260, 3290)
             Assert.Equal(Today, Cur(form.bsAssets)("AppDate"))
             form.bsAssets.Position = form.bsAssets.Find("EquipID", undated)
-            Reply("Calculate Value")
+            Ui.Reply("Calculate Value")
             Click(form.btnAppraisal)
-            Assert.Contains("purchase date", lastMessage)
+            Assert.Contains("purchase date", Ui.LastMessage)
             Assert.True(IsDBNull(Cur(form.bsAssets)("AppraisedValue")))
         End Using
     End Sub
@@ -282,17 +271,17 @@ Public Class MainFormHandlerTests
             Assert.Equal(target, Cur(form.bsAssets)("EquipID"))
             Assert.True(String.IsNullOrEmpty(form.bsAssets.Filter))
             Ui.TypeInto(form.txtBarcodeFind, "NONE-" & word)
-            Reply("Find Asset")
+            Ui.Reply("Find Asset")
             Click(form.btnBarcode)
-            Assert.Contains("NONE-" & word, lastMessage)
+            Assert.Contains("NONE-" & word, Ui.LastMessage)
             Assert.Equal(target, Cur(form.bsAssets)("EquipID"))
 
             Show(form, form.tabOptions, form.tabBarcode)
             Click(form.btnBarcodeGetSerial)
             Assert.Equal("SN-" & word, form.txtBarcode.Text)
-            Reply("Export Bar Code")
+            Ui.Reply("Export Bar Code")
             Click(form.btnBarcodeExport)
-            Assert.Contains("no image", lastMessage)
+            Assert.Contains("no image", Ui.LastMessage)
             Ui.Answer("Barcode Designer", Sub(f) Ui.Press(f, "btnOK"))
             Click(form.btnBarcodeDesigner)
             Assert.IsType(Of Byte())(Cur(form.bsAssets)("Barcode"))
@@ -315,9 +304,9 @@ Public Class MainFormHandlerTests
         End Using
         Using form = Ui.OpenMain(asset)
             Show(form, form.tabOptions, form.tabImage)
-            Reply("Open Picture")
+            Ui.Reply("Open Picture")
             Click(form.btnOpenPicture)
-            Assert.Contains("no picture", lastMessage)
+            Assert.Contains("no picture", Ui.LastMessage)
             AnswerFile("Set Image", source, "Open")
             Click(form.btnSetPicture)
             Using img As Image = Image.FromStream(New IO.MemoryStream(CType(Cur(form.bsAssets)("Picture"), Byte())))
@@ -346,9 +335,9 @@ Public Class MainFormHandlerTests
         IO.File.WriteAllText(file, "manual")
         Using form = Ui.OpenMain(asset)
             Show(form, form.tabOptions, form.layTabAttachments)
-            Reply("Open Link")
+            Ui.Reply("Open Link")
             Click(form.btnOpenAttachment)
-            Assert.Contains("cannot be found", lastMessage)
+            Assert.Contains("cannot be found", Ui.LastMessage)
             AnswerFile("Edit Link", file, "Open")
             Click(form.btnEditAttachment)
             Assert.Equal(file, Cur(form.bsAttachments)("Link"))
@@ -373,9 +362,9 @@ Public Class MainFormHandlerTests
             form.bsAssets.Position = form.bsAssets.Find("EquipID", child)
             Click(form.btnOpenParentAsset)
             Assert.Equal(parent, Cur(form.bsAssets)("EquipID"))
-            Reply("Find Asset")
+            Ui.Reply("Find Asset")
             Click(form.btnOpenParentAsset)
-            Assert.Contains("parent asset", lastMessage)
+            Assert.Contains("parent asset", Ui.LastMessage)
         End Using
     End Sub
 
@@ -413,11 +402,11 @@ Public Class MainFormHandlerTests
             Ui.ClickNavigator(form.dataAssemblies, "ok")
             Assert.Equal(1, Count("SELECT COUNT(*) FROM Equipment WHERE EquipID = @id", "@id", asset))
             Assert.Equal(1, Count("SELECT COUNT(*) FROM Assemblies WHERE AssetID = @id AND InService = 1 AND GroupTitle = 'Assemby Information'", "@id", asset))
-            Reply("WARNING", "No")
+            Ui.Reply("WARNING", "No")
             Ui.ClickNavigator(form.dataAssemblies, "-")
-            Assert.Contains("New Sub-Assembly", lastMessage)
+            Assert.Contains("New Sub-Assembly", Ui.LastMessage)
             Assert.Equal(1, form.bsAssemblies.Count)
-            Reply("WARNING", "Yes")
+            Ui.Reply("WARNING", "Yes")
             Ui.ClickNavigator(form.dataAssemblies, "-")
             Assert.Equal(0, form.bsAssemblies.Count)
             Assert.Equal(0, Count("SELECT COUNT(*) FROM Assemblies WHERE AssetID = @id", "@id", asset))
@@ -440,7 +429,7 @@ Public Class MainFormHandlerTests
             Assert.Equal(IO.Path.GetFileName(file), Cur(form.bsAttachments)("Description"))
             Ui.ClickNavigator(form.dataAttachments, "ok")
             Assert.Equal(1, Count("SELECT COUNT(*) FROM Attachments WHERE ParentID = @id AND Link = @l", "@id", asset, "@l", file))
-            Reply("WARNING", "Yes")
+            Ui.Reply("WARNING", "Yes")
             Ui.ClickNavigator(form.dataAttachments, "-")
             Assert.Equal(0, Count("SELECT COUNT(*) FROM Attachments WHERE ParentID = @id", "@id", asset))
         End Using
@@ -462,9 +451,9 @@ Public Class MainFormHandlerTests
             Ui.TypeInto(form.memoHistoryDetails, "New V-belt fitted")
             Ui.ClickNavigator(form.dataHistory, "ok")
             Assert.Equal("New V-belt fitted", TestDb.Scalar(TestDb.Main, "SELECT Details FROM EquipLog WHERE LogID = @id", "@id", log))
-            Reply("WARNING", "Yes")
+            Ui.Reply("WARNING", "Yes")
             Ui.ClickNavigator(form.dataHistory, "-")
-            Assert.Contains("Belt replaced", lastMessage)
+            Assert.Contains("Belt replaced", Ui.LastMessage)
             Assert.Equal(0, Count("SELECT COUNT(*) FROM EquipLog WHERE EquipID = @id", "@id", asset))
         End Using
     End Sub
@@ -477,9 +466,9 @@ Public Class MainFormHandlerTests
         Using form = Ui.OpenMain(asset)
             Show(form, form.tabOptions, form.tabLinks)
             Ui.PickInLookup("Nav Link Asset " & word)
-            Reply("Linked Assets")
+            Ui.Reply("Linked Assets")
             Ui.ClickNavigator(form.dataLinked, "+")
-            Assert.Contains("itself", lastMessage)
+            Assert.Contains("itself", Ui.LastMessage)
             Assert.Equal(0, form.bsLinks.Count)
             Ui.PickInLookup("Nav Link Other " & word)
             Ui.ClickNavigator(form.dataLinked, "+")
@@ -487,7 +476,7 @@ Public Class MainFormHandlerTests
             Assert.Equal("Nav Link Other " & word, Cur(form.bsLinks)("Description"))
             Ui.ClickNavigator(form.dataLinked, "ok")
             Assert.Equal(1, Count("SELECT COUNT(*) FROM Rec_Links WHERE ParentID = @id AND ChildID = @c", "@id", asset, "@c", other))
-            Reply("WARNING", "Yes")
+            Ui.Reply("WARNING", "Yes")
             Ui.ClickNavigator(form.dataLinked, "-")
             Assert.Equal(0, Count("SELECT COUNT(*) FROM Rec_Links WHERE ParentID = @id", "@id", asset))
         End Using
@@ -498,7 +487,7 @@ Public Class MainFormHandlerTests
         Dim asset As Guid = TestDb.AddAsset("Nav Special Asset")
         Using form = Ui.OpenMain(asset)
             Show(form, form.tabOptions)
-            Reply("Special Field Names", "Yes")
+            Ui.Reply("Special Field Names", "Yes")
             Ui.Answer("Special Fields", Sub(f)
                                             Ui.TypeInto(CType(f, frmAssemblies).txtUser1, "Paint Colour")
                                             Ui.Press(f, "btnOK")
@@ -509,7 +498,7 @@ Public Class MainFormHandlerTests
             Assert.Equal("User Field 10", Cur(form.bsSpecial)("Title10"))
             Ui.ClickNavigator(form.dataSpecial, "ok")
             Assert.Equal(1, Count("SELECT COUNT(*) FROM Special WHERE ParentUID = @id AND Title1 = 'Paint Colour'", "@id", asset))
-            Reply("WARNING", "Yes")
+            Ui.Reply("WARNING", "Yes")
             Ui.ClickNavigator(form.dataSpecial, "-")
             Assert.Equal(0, Count("SELECT COUNT(*) FROM Special WHERE ParentUID = @id", "@id", asset))
         End Using

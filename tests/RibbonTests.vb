@@ -11,11 +11,6 @@ Public Class RibbonTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>Answers the next message box whose caption contains caption with the button named answer.</summary>
-    Private Sub Reply(ByVal caption As String, ByVal answer As String)
-        Ui.Answer(caption, Sub(f) Ui.Press(f, answer))
-    End Sub
-
     ''' <summary>Answers the next date range dialog with "All Dates".</summary>
     Private Sub AllDates()
         Ui.Answer("Select Date Range", Sub(f)
@@ -53,7 +48,7 @@ Public Class RibbonTests
             Assert.Equal("New Asset", form.txtDescription.Text)
             Assert.Same(form.tabDetails, form.TabControl.SelectedTabPage)
             Ui.TypeInto(form.txtDescription, "Added First")
-            Reply("Add New", "Yes")
+            Ui.Reply("Add New", "Yes")
             Click(form.rbAddRecord)
             Assert.Equal(1, CInt(TestDb.Scalar(TestDb.Main, "SELECT COUNT(*) FROM Equipment WHERE Description = 'Added First' AND InService = 1 AND MeterValue = 0")))
             Ui.TypeInto(form.txtDescription, "Added Second")
@@ -93,10 +88,10 @@ Public Class RibbonTests
             TestDb.Exec(TestDb.Main, insert, "@new", Guid.NewGuid, "@id", asset, "@o", other)
         Next
         Using form = Ui.OpenMain(asset)
-            Reply("WARNING", "No")
+            Ui.Reply("WARNING", "No")
             Click(form.rbDBDelete)
             Assert.Equal(1, Count("SELECT COUNT(*) FROM Equipment WHERE EquipID = @id", asset))
-            Reply("WARNING", "Yes")
+            Ui.Reply("WARNING", "Yes")
             Click(form.rbDBDelete)
         End Using
         Assert.Equal(0, Count("SELECT COUNT(*) FROM Equipment WHERE EquipID = @id", asset))
@@ -137,7 +132,7 @@ Public Class RibbonTests
             Assert.False(form.rbPasteAsset.Enabled)
             Click(form.rbCopyAsset)
             form.bsAssets.Position = form.bsAssets.Find("EquipID", target)
-            Reply("Paste Record", "Yes")
+            Ui.Reply("Paste Record", "Yes")
             Click(form.rbPasteAsset)
             Assert.Equal(target, Cur(form)("EquipID"))
             Assert.Equal("Copy Source (CT-1)", form.lblCurrentRecord.Caption)
@@ -372,7 +367,7 @@ Public Class RibbonTests
         Next
         Using form = Ui.OpenMain(asset)
             AllDates()
-            Reply("Fuel Usage Report", "OK")
+            Ui.Reply("Fuel Usage Report", "OK")
             Dim pages As String = Preview(form.rbRptFuelCurrent)
             Assert.Contains("Fuel Van", pages)
             Assert.DoesNotContain("Fuel Forklift", pages)
@@ -381,7 +376,7 @@ Public Class RibbonTests
                                                Ui.Find(Of DateTimePicker)(f, Function(d) d.Name = "dtEnd").Value = New Date(2024, 5, 31)
                                                Ui.Press(f, "btnOK")
                                            End Sub)
-            Reply("Fuel Usage Report", "OK")
+            Ui.Reply("Fuel Usage Report", "OK")
             pages = Preview(form.rbRptFuelAll)
             Assert.Contains("Fuel Van", pages)
             Assert.Contains("Fuel Forklift", pages)
@@ -399,14 +394,14 @@ Public Class RibbonTests
         Next
         Using form = Ui.OpenMain(asset)
             AllDates()
-            Reply("Trip Report", "Yes")
-            Reply("Trip Usage Report", "OK")
+            Ui.Reply("Trip Report", "Yes")
+            Ui.Reply("Trip Usage Report", "OK")
             Dim pages As String = Preview(form.rbRptTrips)
             Assert.Contains("Site visit", pages)
             Assert.DoesNotContain("Supply run", pages)
             AllDates()
-            Reply("Trip Report", "No")
-            Reply("Trip Usage Report", "OK")
+            Ui.Reply("Trip Report", "No")
+            Ui.Reply("Trip Usage Report", "OK")
             pages = Preview(form.rbRptTrips)
             Assert.Contains("Site visit", pages)
             Assert.Contains("Supply run", pages)

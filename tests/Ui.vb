@@ -48,8 +48,20 @@ Module Ui
 
     ''' <summary>The message of a message box (Mono's MessageBoxForm keeps it in msgbox_text).</summary>
     Public Function MessageText(ByVal box As Form) As String
-        Return CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+        Dim field = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return If(field Is Nothing, Nothing, CStr(field.GetValue(box)))
     End Function
+
+    ''' <summary>The message of the last dialog answered through Reply.</summary>
+    Public LastMessage As String
+
+    ''' <summary>Answers the next dialog whose caption contains caption with the button, keeping its message in LastMessage.</summary>
+    Public Sub Reply(ByVal caption As String, Optional ByVal button As String = "OK")
+        Answer(caption, Sub(f)
+                            LastMessage = MessageText(f)
+                            Press(f, button)
+                        End Sub)
+    End Sub
 
     ''' <summary>Clicks the button with the given name or caption on the form.</summary>
     Public Sub Press(ByVal form As Form, ByVal button As String)
