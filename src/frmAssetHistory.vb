@@ -24,8 +24,10 @@ Public Class frmAssetHistory
         'new log
         If IsNew Or LogUID = Guid.Empty Then
             Me.Text = "New Log Entry"
-            ' AddNew makes the new row Current, so the DataRowView read next is that new row.
+            ' AddNew puts the new row last; making it Current lets the DataRowView read next, and the
+            ' bound editors, be that new row.
             bsEquipLog.AddNew()
+            bsEquipLog.MoveLast()
             Dim DRV As DataRowView
             DRV = bsEquipLog.Current
             DRV.Item("LogID") = Guid.NewGuid

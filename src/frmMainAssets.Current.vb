@@ -18,6 +18,13 @@ Partial Class frmMainAssets
             lblCurrentRecord.Caption = drv.Item("Description").ToString
             If Not IsDBNull(drv.Item("Reference")) Then lblCurrentRecord.Caption &= " (" & drv.Item("Reference") & ")"
         End If
+        ' Mono keeps a list's position when a filter shortens the list, past its end; from the first
+        ' row it stays inside.
+        If id <> AssetGuid Then
+            For Each bs In New BindingSource() {bsAssemblies, bsAttachments, bsLinks, bsSpecial, bsEquipLog}
+                bs.Position = 0
+            Next
+        End If
         AssetGuid = id
         bsAssemblies.Filter = "AssetID = '" & id.ToString & "'"
         bsAttachments.Filter = "ParentID = '" & id.ToString & "'"
@@ -35,8 +42,12 @@ Partial Class frmMainAssets
         ShowProperty()
     End Sub
 
+    ''' <summary>
+    ''' Mono raises these also while the position is outside the list (-1 with rows), where Current
+    ''' would throw; an event with the position inside follows.
+    ''' </summary>
     Private Sub bsAssets_CurrentChanged(ByVal sender As Object, ByVal e As EventArgs) Handles bsAssets.PositionChanged, bsAssets.CurrentChanged, bsAssets.ListChanged
-        If Not AddingRecord Then UpdateCurrent()
+        If Not AddingRecord AndAlso (bsAssets.Position >= 0) = (bsAssets.Count > 0) Then UpdateCurrent()
     End Sub
 
     ''' <summary>Fills the read-only property fields from the current asset's property.</summary>

@@ -80,11 +80,13 @@ Partial Class frmMainAssets
     End Function
 
     ''' <summary>
-    ''' Ends the edit of a row written in code and shows it in the bound editors again; Mono's
-    ''' CurrencyManager refreshes them on a reset only once the position has moved.
+    ''' Ends the edit of a row written in code, keeps it current where the sort has moved it, and
+    ''' shows it in the bound editors again; Mono's CurrencyManager refreshes them on a reset only
+    ''' once the position has moved.
     ''' </summary>
     Private Sub EndRowEdit(ByVal drv As DataRowView, ByVal bs As BindingSource)
         drv.EndEdit()
+        bs.Position = bs.IndexOf(drv)
         bs.ResetBindings(False)
     End Sub
 

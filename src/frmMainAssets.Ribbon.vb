@@ -38,7 +38,7 @@ Partial Class frmMainAssets
         drv.Item("IsSub") = False
         drv.Item("Selected") = False
         AddingRecord = False
-        bsAssets.ResetCurrentItem()
+        bsAssets.ResetBindings(False)
         UpdateCurrent()
         TabControl.SelectedTabPage = tabDetails
         txtDescription.Focus()
@@ -58,6 +58,7 @@ Partial Class frmMainAssets
         Next
         EvvaRixDataSet.RejectChanges()
         AddingAsset = False
+        bsAssets.ResetBindings(False)
         UpdateCurrent()
     End Sub
 
@@ -216,11 +217,17 @@ Partial Class frmMainAssets
     End Sub
 
     Private Sub FilterMeters()
-        bsAssets.Filter = "UseMeter = True"
+        FilterAssets("UseMeter = True")
+    End Sub
+
+    ''' <summary>Filters the asset list from its first row, which stays inside the list (see UpdateCurrent).</summary>
+    Private Sub FilterAssets(ByVal filter As String)
+        bsAssets.Position = 0
+        bsAssets.Filter = filter
     End Sub
 
     Private Sub rbFilterSelected_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles rbFilterSelected.ItemClick
-        bsAssets.Filter = "Selected = True"
+        FilterAssets("Selected = True")
     End Sub
 
     Private Sub rbPrintGrid_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles rbPrintGrid.ItemClick

@@ -23,12 +23,20 @@ Public Class MainFormTests
     Public Sub MovingToAnotherAssetUpdatesTheStatusBarAndChildLists()
         Dim first As Guid = TestDb.AddAsset("Aab Moving First")
         Dim second As Guid = TestDb.AddAsset("Aac Moving Second", "MS-2")
-        TestDb.Exec(TestDb.Main, "INSERT INTO EquipLog (LogID, EquipID, Entry) VALUES (@id, @a, 'First log')", "@id", Guid.NewGuid, "@a", first)
+        For Each entry In {"First log", "First log 2", "First log 3"}
+            TestDb.Exec(TestDb.Main, "INSERT INTO EquipLog (LogID, EquipID, Entry) VALUES (@id, @a, @e)", "@id", Guid.NewGuid, "@a", first, "@e", entry)
+        Next
         TestDb.Exec(TestDb.Main, "INSERT INTO EquipLog (LogID, EquipID, Entry) VALUES (@id, @a, 'Second log')", "@id", Guid.NewGuid, "@a", second)
+        TestDb.Exec(TestDb.Main, "INSERT INTO Assemblies (AssemblyID, AssetID, Description) VALUES (@id, @a, 'Moving Mast')", "@id", Guid.NewGuid, "@a", first)
         Using form = Ui.OpenMain()
             form.bsAssets.Position = form.bsAssets.Find("EquipID", first)
             Assert.Equal("First log", CType(form.bsEquipLog.Current, DataRowView)("Entry"))
+            Assert.Equal("Moving Mast", form.txtChildDescription.Text)
+            form.TabControl.SelectedTabPage = form.tabHistory
+            form.bsEquipLog.Position = 2
             form.bsAssets.MoveNext()
+            Ui.ClickNavigator(form.dataHistory, "|<")
+            Assert.Equal("", form.txtChildDescription.Text)
             Assert.Equal("Aac Moving Second (MS-2)", form.lblCurrentRecord.Caption)
             Assert.Equal("Record " & (form.bsAssets.Position + 1) & " of " & form.bsAssets.Count, form.lblRecordxOFx.Caption)
             Assert.Equal(1, form.bsEquipLog.Count)

@@ -43,14 +43,19 @@ Public Class RibbonTests
     Public Sub AddNewAddsAnAssetOfferingToSaveTheLastOne()
         TestDb.AddAsset("Add Base")
         Using form = Ui.OpenMain()
+            form.TabControl.SelectedTabPage = form.tabDetails
+            Application.DoEvents()
+            Click(form.rbDBMoveLast)
             Click(form.rbDBAddNew)
             Assert.Equal("New Asset", form.lblCurrentRecord.Caption)
             Assert.Equal("New Asset", form.txtDescription.Text)
+            Assert.True(form.ckInService.Checked)
+            Assert.Equal("0", form.txtMeterReading.Text)
             Assert.Same(form.tabDetails, form.TabControl.SelectedTabPage)
             Ui.TypeInto(form.txtDescription, "Added First")
             Ui.Reply("Add New", "Yes")
             Click(form.rbAddRecord)
-            Assert.Equal(1, CInt(TestDb.Scalar(TestDb.Main, "SELECT COUNT(*) FROM Equipment WHERE Description = 'Added First' AND InService = 1 AND MeterValue = 0")))
+            Assert.Equal(1, CInt(TestDb.Scalar(TestDb.Main, "SELECT COUNT(*) FROM Equipment WHERE Description = 'Added First' AND InService = 1 AND MeterValue = 0 AND UseMeter = 0 AND Selected = 0")))
             Ui.TypeInto(form.txtDescription, "Added Second")
             Click(form.rbDBPostChanges)
             Assert.Equal(1, CInt(TestDb.Scalar(TestDb.Main, "SELECT COUNT(*) FROM Equipment WHERE Description = 'Added Second' AND UseMeter = 0")))
@@ -61,17 +66,35 @@ Public Class RibbonTests
     <Fact>
     Public Sub AnEditIsSavedOrCancelled()
         Dim asset As Guid = TestDb.AddAsset("Edit Me")
+        Dim after As Guid = TestDb.AddAsset("Edit Mea")
         Using form = Ui.OpenMain(asset)
             form.TabControl.SelectedTabPage = form.tabDetails
             Ui.TypeInto(form.txtModelNo, "M-100")
+            For Each typed In {"Edit Meb", "Edit Mebb"}
+                Ui.TypeInto(form.txtDescription, typed)
+                Assert.Equal(asset, Cur(form)("EquipID"))
+            Next
+            Ui.TypeInto(form.txtMeterReading, "1234.5")
             Click(form.rbSaveChanges)
-            Assert.Equal("M-100", TestDb.Scalar(TestDb.Main, "SELECT ModelNo FROM Equipment WHERE EquipID = @id", "@id", asset))
+            Assert.Equal(asset, Cur(form)("EquipID"))
+            Assert.Equal("1234", form.txtMeterReading.Text)
+            Assert.Equal(1, Count("SELECT COUNT(*) FROM Equipment WHERE EquipID = @id AND ModelNo = 'M-100' AND Description = 'Edit Mebb' AND MeterValue = 1234", asset))
+            Assert.Equal("Edit Mea", TestDb.Scalar(TestDb.Main, "SELECT Description FROM Equipment WHERE EquipID = @id", "@id", after))
+            Click(form.rbDBMovePrevious)
+            form.bsAssets.Position = form.bsAssets.Find("EquipID", asset)
             Ui.TypeInto(form.txtDescription, "Edit Me Not")
+            Ui.TypeInto(form.txtModelNo, "XXX")
             Click(form.rbDBCancelChanges)
-            Assert.Equal("Edit Me", Cur(form)("Description"))
-            Assert.Equal("Edit Me", form.lblCurrentRecord.Caption)
+            Assert.Equal("Edit Mebb", Cur(form)("Description"))
+            Assert.Equal("Edit Mebb", form.lblCurrentRecord.Caption)
+            Assert.Equal("Edit Mebb", form.txtDescription.Text)
+            Assert.Equal("M-100", form.txtModelNo.Text)
+            Ui.TypeInto(form.txtModelNo, "M-200")
+            Ui.Reply("Save Changes")
+            Ui.LastMessage = Nothing
             Click(form.rbSaveChanges)
-            Assert.Equal("Edit Me", TestDb.Scalar(TestDb.Main, "SELECT Description FROM Equipment WHERE EquipID = @id", "@id", asset))
+            Assert.Null(Ui.LastMessage)
+            Assert.Equal(1, Count("SELECT COUNT(*) FROM Equipment WHERE EquipID = @id AND ModelNo = 'M-200' AND Description = 'Edit Mebb'", asset))
         End Using
     End Sub
 
@@ -88,11 +111,15 @@ Public Class RibbonTests
             TestDb.Exec(TestDb.Main, insert, "@new", Guid.NewGuid, "@id", asset, "@o", other)
         Next
         Using form = Ui.OpenMain(asset)
+            form.TabControl.SelectedTabPage = form.tabDetails
+            Application.DoEvents()
             Ui.Reply("WARNING", "No")
             Click(form.rbDBDelete)
             Assert.Equal(1, Count("SELECT COUNT(*) FROM Equipment WHERE EquipID = @id", asset))
             Ui.Reply("WARNING", "Yes")
             Click(form.rbDBDelete)
+            Assert.Equal(Cur(form)("Description"), form.txtDescription.Text)
+            Assert.Equal(form.bsAssets.Count, Ui.Find(Of DataGridView)(form.gridLookup, Function(g) True).Rows.Count)
         End Using
         Assert.Equal(0, Count("SELECT COUNT(*) FROM Equipment WHERE EquipID = @id", asset))
         Assert.Equal(0, Count("SELECT COUNT(*) FROM Assemblies WHERE AssetID = @id", asset))
@@ -174,7 +201,10 @@ Public Class RibbonTests
         TestDb.Exec(TestDb.Main, "UPDATE Equipment SET UseMeter = 1 WHERE EquipID = @id", "@id", meter)
         TestDb.Exec(TestDb.Main, "UPDATE Equipment SET Selected = 1 WHERE EquipID = @id", "@id", chosen)
         Using form = Ui.OpenMain()
+            Click(form.rbDBMoveLast)
+            Ui.Find(Of CheckBox)(form.ckSelected, Function(c) True).Checked = True
             Click(form.rbFilterMeters)
+            Click(form.rbDBMovePrevious)
             Assert.NotEqual(-1, form.bsAssets.Find("EquipID", meter))
             Assert.Equal(-1, form.bsAssets.Find("EquipID", plain))
             Click(form.rbFilterSelected)
@@ -183,6 +213,15 @@ Public Class RibbonTests
             Click(form.rbFind)
             Assert.Same(form.tabLookup, form.TabControl.SelectedTabPage)
             Assert.True(form.GridView3.OptionsView.ShowAutoFilterRow)
+            Dim grid As DataGridView = Ui.Find(Of DataGridView)(form.gridLookup, Function(g) True)
+            Dim filterBox As TextBox = Ui.Find(Of TextBox)(form.gridLookup, Function(t) TypeOf t.Tag Is DataGridViewColumn AndAlso CType(t.Tag, DataGridViewColumn).DataPropertyName = "Description")
+            For Each typed In {"Z", "Zq", ""}
+                filterBox.Text = typed
+                Application.DoEvents()
+            Next
+            Assert.NotEqual(0, form.bsAssets.Count)
+            Assert.Equal(form.bsAssets.Count, grid.Rows.Count)
+            Assert.Equal("Record 1 of " & form.bsAssets.Count, form.lblRecordxOFx.Caption)
             form.bsAssets.Sort = "Reference DESC"
             Click(form.rbDefaultSort)
             Assert.False(form.ckFilterRow.Checked)

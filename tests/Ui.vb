@@ -70,12 +70,18 @@ Module Ui
 
     ''' <summary>
     ''' Clicks the navigator's button that shows the given glyph (+ Append, - Remove, ok End Edit,
-    ''' x Cancel Edit, |< < > >| moves), which must be showing and enabled.
+    ''' x Cancel Edit, |< < > >| moves), which must be showing and enabled, as must all its buttons
+    ''' be, side by side inside the navigator.
     ''' </summary>
     Public Sub ClickNavigator(ByVal navigator As Control, ByVal glyph As String)
         Dim strip As ToolStrip = Find(Of ToolStrip)(navigator, Function(t) True)
         Dim item As ToolStripItem = strip.Items.Cast(Of ToolStripItem).First(Function(i) i.Text = glyph)
         Assert.True(strip.Visible AndAlso item.Enabled, navigator.Name & " " & glyph & " cannot be clicked")
+        Dim shown = strip.Items.Cast(Of ToolStripItem).Where(Function(i) TypeOf i Is ToolStripButton AndAlso i.Available).ToList()
+        For n As Integer = 0 To shown.Count - 1
+            Assert.True(shown(n).Placement = ToolStripItemPlacement.Main AndAlso navigator.ClientRectangle.Contains(shown(n).Bounds), navigator.Name & " " & shown(n).Text & " is out of reach")
+            If n > 0 Then Assert.True(shown(n).Bounds.Left >= shown(n - 1).Bounds.Right, navigator.Name & " " & shown(n).Text & " overlaps " & shown(n - 1).Text)
+        Next
         item.PerformClick()
         Application.DoEvents()
     End Sub

@@ -82,26 +82,22 @@ Namespace DevExpress.XtraEditors.Controls
 
         Protected Overrides Sub InsertItem(index As Integer, item As Object)
             MyBase.InsertItem(index, item)
-            Owner.Box.Items.Insert(index, item)
-            Owner.ShowValue()
+            Owner.ChangeItems(Sub() Owner.Box.Items.Insert(index, item))
         End Sub
 
         Protected Overrides Sub RemoveItem(index As Integer)
             MyBase.RemoveItem(index)
-            Owner.Box.Items.RemoveAt(index)
-            Owner.ShowValue()
+            Owner.ChangeItems(Sub() Owner.Box.Items.RemoveAt(index))
         End Sub
 
         Protected Overrides Sub ClearItems()
             MyBase.ClearItems()
-            Owner.Box.Items.Clear()
-            Owner.ShowValue()
+            Owner.ChangeItems(Sub() Owner.Box.Items.Clear())
         End Sub
 
         Protected Overrides Sub SetItem(index As Integer, item As Object)
             MyBase.SetItem(index, item)
-            Owner.Box.Items(index) = item
-            Owner.ShowValue()
+            Owner.ChangeItems(Sub() Owner.Box.Items(index) = item)
         End Sub
     End Class
 End Namespace
@@ -258,6 +254,9 @@ Namespace DevExpress.XtraEditors
         ''' <summary>True while typed text is being read, so the text is not rewritten under the user.</summary>
         Protected typing As Boolean
         Private current As Object
+        ''' <summary>The value a binding last showed, and True while a binding is about to show one.</summary>
+        Private bound As Object
+        Private binding As Boolean
         Private tip As SuperToolTip
 
         Public Event EditValueChanged As EventHandler
@@ -292,6 +291,8 @@ Namespace DevExpress.XtraEditors
                 Return current
             End Get
             Set(newValue As Object)
+                If binding Then bound = newValue
+                binding = False
                 If Object.Equals(newValue, current) Then Return
                 current = newValue
                 ShowValue()
@@ -339,6 +340,7 @@ Namespace DevExpress.XtraEditors
             Dim b As Binding = TryCast(e.Element, Binding)
             If e.Action <> CollectionChangeAction.Add OrElse b Is Nothing Then Return
             AddHandler b.Format, Sub(s, ce)
+                                     binding = b.PropertyName <> "Tag"
                                      If ce.Value IsNot Nothing AndAlso Not TypeOf ce.Value Is DBNull Then Return
                                      If ce.DesiredType Is GetType(Integer) Then ce.Value = -1
                                      If ce.DesiredType Is GetType(Boolean) Then ce.Value = False
@@ -348,7 +350,9 @@ Namespace DevExpress.XtraEditors
 
         ''' <summary>
         ''' A value the user gave: it becomes EditValue and goes to the bound fields at once (Mono's
-        ''' Form.Validate does not validate controls, and toolbar clicks take no focus).
+        ''' Form.Validate does not validate controls, and toolbar clicks take no focus). As .NET's
+        ''' CurrencyManager does for the current row, the write begins an edit of the row, so it stays
+        ''' pending until the edit ends; the editor then shows what the field took.
         ''' </summary>
         Protected Sub UserChanged(newValue As Object)
             EditValue = newValue
@@ -357,8 +361,37 @@ Namespace DevExpress.XtraEditors
 
         Private Sub WriteBindings()
             For Each b As Binding In DataBindings
-                If b.IsBinding AndAlso b.DataSourceUpdateMode <> DataSourceUpdateMode.Never AndAlso b.BindingManagerBase.Count > 0 Then b.WriteValue()
+                If Not b.IsBinding OrElse b.DataSourceUpdateMode = DataSourceUpdateMode.Never OrElse b.BindingManagerBase.Count = 0 Then Continue For
+                Dim row As IEditableObject = TryCast(b.BindingManagerBase.Current, IEditableObject)
+                If row IsNot Nothing Then row.BeginEdit()
+                b.WriteValue()
+                b.ReadValue()
             Next
+        End Sub
+
+        ''' <summary>
+        ''' Leaving the editor writes its value only when it differs from what a binding last showed:
+        ''' Mono's Binding would write every bound value back on validation, changed or not, where
+        ''' .NET writes only a changed one.
+        ''' </summary>
+        Protected Overrides Sub OnValidating(e As CancelEventArgs)
+            If Not Object.Equals(EditValue, bound) Then MyBase.OnValidating(e)
+        End Sub
+
+        ''' <summary>An editor whose list has no rows shows no value, as in .NET; Mono's Binding leaves it as it was.</summary>
+        Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
+            MyBase.OnBindingContextChanged(e)
+            For Each b As Binding In DataBindings
+                If b.BindingManagerBase Is Nothing Then Continue For
+                RemoveHandler b.BindingManagerBase.PositionChanged, AddressOf ListPositionChanged
+                AddHandler b.BindingManagerBase.PositionChanged, AddressOf ListPositionChanged
+            Next
+        End Sub
+
+        Private Sub ListPositionChanged(sender As Object, e As EventArgs)
+            If CType(sender, BindingManagerBase).Count > 0 Then Return
+            binding = True
+            EditValue = Nothing
         End Sub
 
         Protected Overrides Sub OnGotFocus(e As EventArgs)
@@ -606,6 +639,14 @@ Namespace DevExpress.XtraEditors
             RaiseEvent SelectedIndexChanged(Me, e)
         End Sub
 
+        ''' <summary>Changes the drop-down's items; the value stays, as a combo's value is its text, in the list or not.</summary>
+        Friend Sub ChangeItems(change As Action)
+            pushing = True
+            change()
+            pushing = False
+            ShowValue()
+        End Sub
+
         Friend Overrides Sub ShowValue()
             If Box.DropDownStyle <> ComboBoxStyle.DropDownList Then
                 MyBase.ShowValue()
@@ -846,8 +887,9 @@ Namespace DevExpress.XtraEditors
         CancelEdit
     End Enum
 
+    ''' <summary>A small glyph button, so that all of a navigator's buttons fit at its designed size.</summary>
     Public Class NavigatorButton
-        Friend ReadOnly View As New ToolStripButton()
+        Friend ReadOnly View As New ToolStripButton() With {.AutoSize = False, .Size = New Size(17, 17), .Margin = Padding.Empty, .Padding = Padding.Empty}
         Private shown As Boolean = True
 
         Friend Sub New(type As NavigatorButtonType, glyph As String)

@@ -404,7 +404,9 @@ Namespace DevExpress.XtraGrid
                 Next
             End If
             appliedFilter = String.Join(" AND ", parts)
-            If bs.Filter <> appliedFilter Then bs.Filter = appliedFilter
+            If bs.Filter = appliedFilter Then Return
+            bs.Position = 0 ' Mono leaves the position past the end of a list the filter shortens
+            bs.Filter = appliedFilter
         End Sub
 
         ''' <summary>The group panel orders the rows by the chosen column, so rows of one value come together.</summary>
