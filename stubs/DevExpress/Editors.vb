@@ -956,7 +956,8 @@ Namespace DevExpress.XtraEditors
     Public Class DataNavigator
         Inherits Control
 
-        Private ReadOnly strip As New ToolStrip() With {.Dock = DockStyle.Fill, .AutoSize = False, .GripStyle = ToolStripGripStyle.Hidden, .Padding = Padding.Empty}
+        Private ReadOnly strip As New ToolStrip() With {.Dock = DockStyle.Fill, .AutoSize = False, .GripStyle = ToolStripGripStyle.Hidden, .Padding = Padding.Empty,
+            .LayoutStyle = ToolStripLayoutStyle.Flow, .Font = New Font(FontFamily.GenericSansSerif, 7)}
         Private ReadOnly position As New ToolStripLabel()
         Private source As BindingSource
 
