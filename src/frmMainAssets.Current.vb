@@ -18,19 +18,12 @@ Partial Class frmMainAssets
             lblCurrentRecord.Caption = drv.Item("Description").ToString
             If Not IsDBNull(drv.Item("Reference")) Then lblCurrentRecord.Caption &= " (" & drv.Item("Reference") & ")"
         End If
-        ' Mono keeps a list's position when a filter shortens the list, past its end; from the first
-        ' row it stays inside.
-        If id <> AssetGuid Then
-            For Each bs In New BindingSource() {bsAssemblies, bsAttachments, bsLinks, bsSpecial, bsEquipLog}
-                bs.Position = 0
-            Next
-        End If
         AssetGuid = id
-        bsAssemblies.Filter = "AssetID = '" & id.ToString & "'"
-        bsAttachments.Filter = "ParentID = '" & id.ToString & "'"
-        bsLinks.Filter = "ParentID = '" & id.ToString & "'"
-        bsSpecial.Filter = "ParentUID = '" & id.ToString & "'"
-        bsEquipLog.Filter = "EquipID = '" & id.ToString & "'"
+        SetFilter(bsAssemblies, "AssetID = '" & id.ToString & "'")
+        SetFilter(bsAttachments, "ParentID = '" & id.ToString & "'")
+        SetFilter(bsLinks, "ParentID = '" & id.ToString & "'")
+        SetFilter(bsSpecial, "ParentUID = '" & id.ToString & "'")
+        SetFilter(bsEquipLog, "EquipID = '" & id.ToString & "'")
         txtSafetyIns.Text = ""
         If drv IsNot Nothing AndAlso Not IsDBNull(drv.Item("SafetyInsID")) Then
             txtSafetyIns.Text = modWorkFunctions.InstructionTitle(drv.Item("SafetyInsID"))
@@ -40,6 +33,16 @@ Partial Class frmMainAssets
             picBarcode.Image = Image.FromStream(New IO.MemoryStream(CType(drv.Item("Barcode"), Byte())))
         End If
         ShowProperty()
+    End Sub
+
+    ''' <summary>
+    ''' Filters a list from its first row: Mono keeps a list's position when a filter shortens the
+    ''' list, past its end, where the first row stays inside.
+    ''' </summary>
+    Private Sub SetFilter(ByVal bs As BindingSource, ByVal filter As String)
+        If bs.Filter = filter Then Exit Sub
+        bs.Position = 0
+        bs.Filter = filter
     End Sub
 
     ''' <summary>

@@ -217,17 +217,11 @@ Partial Class frmMainAssets
     End Sub
 
     Private Sub FilterMeters()
-        FilterAssets("UseMeter = True")
-    End Sub
-
-    ''' <summary>Filters the asset list from its first row, which stays inside the list (see UpdateCurrent).</summary>
-    Private Sub FilterAssets(ByVal filter As String)
-        bsAssets.Position = 0
-        bsAssets.Filter = filter
+        SetFilter(bsAssets, "UseMeter = True")
     End Sub
 
     Private Sub rbFilterSelected_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles rbFilterSelected.ItemClick
-        FilterAssets("Selected = True")
+        SetFilter(bsAssets, "Selected = True")
     End Sub
 
     Private Sub rbPrintGrid_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles rbPrintGrid.ItemClick

@@ -255,8 +255,8 @@ Namespace DevExpress.XtraEditors
         Protected typing As Boolean
         Private current As Object
         ''' <summary>The value a binding last showed, and True while a binding is about to show one.</summary>
-        Private bound As Object
-        Private binding As Boolean
+        Private boundValue As Object
+        Private bindingShows As Boolean
         Private tip As SuperToolTip
 
         Public Event EditValueChanged As EventHandler
@@ -291,8 +291,8 @@ Namespace DevExpress.XtraEditors
                 Return current
             End Get
             Set(newValue As Object)
-                If binding Then bound = newValue
-                binding = False
+                If bindingShows Then boundValue = newValue
+                bindingShows = False
                 If Object.Equals(newValue, current) Then Return
                 current = newValue
                 ShowValue()
@@ -340,7 +340,7 @@ Namespace DevExpress.XtraEditors
             Dim b As Binding = TryCast(e.Element, Binding)
             If e.Action <> CollectionChangeAction.Add OrElse b Is Nothing Then Return
             AddHandler b.Format, Sub(s, ce)
-                                     binding = b.PropertyName <> "Tag"
+                                     bindingShows = b.PropertyName <> "Tag"
                                      If ce.Value IsNot Nothing AndAlso Not TypeOf ce.Value Is DBNull Then Return
                                      If ce.DesiredType Is GetType(Integer) Then ce.Value = -1
                                      If ce.DesiredType Is GetType(Boolean) Then ce.Value = False
@@ -375,7 +375,7 @@ Namespace DevExpress.XtraEditors
         ''' .NET writes only a changed one.
         ''' </summary>
         Protected Overrides Sub OnValidating(e As CancelEventArgs)
-            If Not Object.Equals(EditValue, bound) Then MyBase.OnValidating(e)
+            If Not Object.Equals(EditValue, boundValue) Then MyBase.OnValidating(e)
         End Sub
 
         ''' <summary>An editor whose list has no rows shows no value, as in .NET; Mono's Binding leaves it as it was.</summary>
@@ -390,7 +390,7 @@ Namespace DevExpress.XtraEditors
 
         Private Sub ListPositionChanged(sender As Object, e As EventArgs)
             If CType(sender, BindingManagerBase).Count > 0 Then Return
-            binding = True
+            bindingShows = True
             EditValue = Nothing
         End Sub
 
