@@ -113,9 +113,7 @@ Partial Class frmMainAssets
         For Each col As DataColumn In EvvaRixDataSet.Equipment.Columns
             If col.ColumnName <> "EquipID" AndAlso col.ColumnName <> "Reference" Then drv.Item(col.ColumnName) = found(0).Item(col)
         Next
-        Dim id As Guid = drv.Item("EquipID")
         EndRowEdit(drv, bsAssets)
-        bsAssets.Position = bsAssets.Find("EquipID", id)
     End Sub
 
     Private Sub rbRefreshData_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles rbRefreshData.ItemClick
