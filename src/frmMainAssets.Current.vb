@@ -37,10 +37,12 @@ Partial Class frmMainAssets
 
     ''' <summary>
     ''' Filters a list from its first row: Mono keeps a list's position when a filter shortens the
-    ''' list, past its end, where the first row stays inside.
+    ''' list, past its end, where the first row stays inside. The current row's edit ends first, so
+    ''' that a row the filter hides keeps no edit that the next save would miss.
     ''' </summary>
     Private Sub SetFilter(ByVal bs As BindingSource, ByVal filter As String)
         If bs.Filter = filter Then Exit Sub
+        bs.EndEdit()
         bs.Position = 0
         bs.Filter = filter
     End Sub

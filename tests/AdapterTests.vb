@@ -15,8 +15,12 @@ Public Class AdapterTests
         row("ServiceDate") = New DateTime(2025, 3, 4)
         row("InService") = True
         row("Cost") = 12.5
+        row("PurchaseCost") = 18250.75D
         row("PurchaseDate") = New DateTime(2024, 1, 2)
         ds.Equipment.Rows.Add(row)
+        ta.Update(ds.Equipment)
+        Assert.Equal(18251D, row("PurchaseCost"))
+        row("ModelNo") = "P-1"
         ta.Update(ds.Equipment)
 
         Dim fresh As New EvvaRixDataSet

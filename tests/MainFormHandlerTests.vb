@@ -99,10 +99,10 @@ Public Class MainFormHandlerTests
                 Assert.Equal(lists(i), ListOf(item))
                 Assert.Contains(item, combos(i).Properties.Items.Cast(Of Object).Select(Function(o) o.ToString))
                 Dim box As ComboBox = Ui.Find(Of ComboBox)(combos(i), Function(c) True)
-                box.Focus()
                 box.DroppedDown = True
                 Application.DoEvents()
-                box.DroppedDown = False
+                Ui.PressKey(form, Keys.Escape)
+                Assert.False(box.DroppedDown)
                 buttons(i).Focus()
                 Application.DoEvents()
             Next
@@ -214,6 +214,7 @@ Public Class MainFormHandlerTests
     Public Sub SetupFieldsEditsTheSubAssemblyFieldNamesInTheAssembliesDialog()
         Dim asset As Guid = TestDb.AddAsset("Fields Asset")
         AddAssembly(asset, "Fields Motor")
+        Dim bare As Guid = TestDb.AddAsset("Fields Bare")
         Using form = Ui.OpenMain(asset)
             Show(form, form.tabSubs)
             Dim shown As String = Nothing
@@ -235,6 +236,9 @@ Public Class MainFormHandlerTests
                                         End Sub)
             Click(form.btnSetAssemblyFields)
             Assert.Equal("Drive Data", Cur(form.bsAssemblies)("GroupTitle"))
+            Assert.Equal("Drive Data|Belt Size", form.groupSubInformation.Text & "|" & form.lblSub10.Text)
+            form.bsAssets.Position = form.bsAssets.Find("EquipID", bare)
+            Assert.Equal("|", form.groupSubInformation.Text & "|" & form.lblSub10.Text)
         End Using
     End Sub
 

@@ -196,7 +196,7 @@ Public Class RibbonTests
     <Fact>
     Public Sub FiltersShowMatchingAssetsAndDefaultSortShowsAllByDescription()
         Dim meter As Guid = TestDb.AddAsset("Filter Meter")
-        Dim chosen As Guid = TestDb.AddAsset("Filter Chosen")
+        Dim chosen As Guid = TestDb.AddAsset("Filter Selected")
         Dim plain As Guid = TestDb.AddAsset("Filter Plain")
         TestDb.Exec(TestDb.Main, "UPDATE Equipment SET UseMeter = 1 WHERE EquipID = @id", "@id", meter)
         TestDb.Exec(TestDb.Main, "UPDATE Equipment SET Selected = 1 WHERE EquipID = @id", "@id", chosen)
@@ -210,6 +210,11 @@ Public Class RibbonTests
             Click(form.rbFilterSelected)
             Assert.NotEqual(-1, form.bsAssets.Find("EquipID", chosen))
             Assert.Equal(-1, form.bsAssets.Find("EquipID", meter))
+            Dim edited As Guid = Cur(form)("EquipID")
+            form.TabControl.SelectedTabPage = form.tabDetails
+            Application.DoEvents()
+            Ui.TypeInto(form.txtModelNo, "MX-9")
+            Click(form.rbFilterMeters)
             Click(form.rbFind)
             Assert.Same(form.tabLookup, form.TabControl.SelectedTabPage)
             Assert.True(form.GridView3.OptionsView.ShowAutoFilterRow)
@@ -228,6 +233,8 @@ Public Class RibbonTests
             Assert.Equal(3, {meter, chosen, plain}.Count(Function(id) form.bsAssets.Find("EquipID", id) <> -1))
             Dim names = form.bsAssets.List.Cast(Of DataRowView).Select(Function(r) r("Description").ToString).ToList()
             Assert.Equal(names.OrderBy(Function(s) s, StringComparer.OrdinalIgnoreCase), names)
+            Click(form.rbSaveChanges)
+            Assert.Equal(1, Count("SELECT COUNT(*) FROM Equipment WHERE EquipID = @id AND ModelNo = 'MX-9'", edited))
         End Using
     End Sub
 

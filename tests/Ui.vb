@@ -86,6 +86,16 @@ Module Ui
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Presses a key in the control of the form that has the focus, as the message loop passes it on.</summary>
+    Public Sub PressKey(ByVal form As Form, ByVal key As Keys)
+        Dim target As Control = If(Find(Of Control)(form, Function(c) c.Focused), form)
+        Dim m As Message = Message.Create(target.Handle, &H100, New IntPtr(key), IntPtr.Zero)
+        If target.PreProcessControlMessage(m) <> PreProcessControlState.MessageProcessed Then
+            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {m})
+        End If
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>The first control of type T on the form that matches.</summary>
     Public Function Find(Of T As Control)(ByVal parent As Control, ByVal match As Func(Of T, Boolean)) As T
         For Each c As Control In parent.Controls

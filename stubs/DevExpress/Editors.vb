@@ -595,6 +595,8 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             Properties.Items.Owner = Me
             AddHandler Box.SelectedIndexChanged, Sub() If Not pushing AndAlso Box.SelectedIndex >= 0 Then UserChanged(Box.SelectedItem)
+            ' Opening the list takes the focus, as in .NET, so that Escape then closes it.
+            AddHandler Box.DropDown, Sub() Box.Focus()
         End Sub
 
         Public Shadows ReadOnly Property Properties As RepositoryItemComboBox

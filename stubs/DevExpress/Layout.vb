@@ -125,10 +125,20 @@ Namespace DevExpress.XtraLayout
 
         Public ReadOnly Property DataBindings As ControlBindingsCollection Implements IBindableComponent.DataBindings
             Get
-                If bindings Is Nothing Then bindings = New ControlBindingsCollection(Me)
+                If bindings Is Nothing Then
+                    bindings = New ControlBindingsCollection(Me)
+                    AddHandler bindings.CollectionChanged, AddressOf BindingAdded
+                End If
                 Return bindings
             End Get
         End Property
+
+        ''' <summary>A text bound to a list with no rows shows none, as in .NET; Mono's Binding leaves it as it was.</summary>
+        Private Sub BindingAdded(sender As Object, e As CollectionChangeEventArgs)
+            Dim b As Binding = TryCast(e.Element, Binding)
+            If e.Action <> CollectionChangeAction.Add OrElse b Is Nothing OrElse b.BindingManagerBase Is Nothing Then Return
+            AddHandler b.BindingManagerBase.PositionChanged, Sub(s, pe) If CType(s, BindingManagerBase).Count = 0 Then Text = ""
+        End Sub
 
         ''' <summary>An item has a context of its own, so its bindings start as they are added.</summary>
         Public Property BindingContext As BindingContext Implements IBindableComponent.BindingContext

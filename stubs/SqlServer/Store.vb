@@ -47,6 +47,18 @@ Class Store
             Types(table)(r.GetString(0)) = r.GetString(1)
           End While
         End Using
+        ' As SQL Server does, a decimal column stores a value converted to its declared scale:
+        ' 18250.75 in decimal(18,0) is 18251.
+        Dim rounded As New List(Of String)
+        For Each col As KeyValuePair(Of String, String) In Types(table)
+          Dim c As New Column
+          c.SetType(col.Value)
+          If c.Type = "decimal" Then rounded.Add(String.Format("[{0}] = round([{0}], {1})", col.Key, c.Scale))
+        Next
+        For Each change As String In If(rounded.Count = 0, {}, {"INSERT", "UPDATE"})
+          Command(String.Format("CREATE TEMP TRIGGER [{0}_{1}] AFTER {1} ON [{0}] BEGIN UPDATE [{0}] SET {2} WHERE rowid = NEW.rowid; END",
+                                table, change, String.Join(", ", rounded)), Nothing).ExecuteNonQuery()
+        Next
       Next
     End SyncLock
   End Sub
