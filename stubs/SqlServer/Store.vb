@@ -55,7 +55,8 @@ Class Store
           c.SetType(col.Value)
           If c.Type = "decimal" Then rounded.Add(String.Format("[{0}] = round([{0}], {1})", col.Key, c.Scale))
         Next
-        For Each change As String In If(rounded.Count = 0, {}, {"INSERT", "UPDATE"})
+        If rounded.Count = 0 Then Continue For
+        For Each change As String In {"INSERT", "UPDATE"}
           Command(String.Format("CREATE TEMP TRIGGER [{0}_{1}] AFTER {1} ON [{0}] BEGIN UPDATE [{0}] SET {2} WHERE rowid = NEW.rowid; END",
                                 table, change, String.Join(", ", rounded)), Nothing).ExecuteNonQuery()
         Next
