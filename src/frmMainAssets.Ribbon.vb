@@ -205,6 +205,7 @@ Partial Class frmMainAssets
     End Sub
 
     Private Sub DefaultSort()
+        bsAssets.EndEdit()
         bsAssets.RemoveFilter()
         bsAssets.Sort = "Description"
         ckFilterRow.Checked = False

@@ -22,6 +22,11 @@ Public Class AdapterTests
         Assert.Equal(18251D, row("PurchaseCost"))
         row("ModelNo") = "P-1"
         ta.Update(ds.Equipment)
+        ' A later login, after this session has closed, rounds as well.
+        SqlClient.SqlConnection.ClearAllPools()
+        row("PurchaseCost") = 500.5D
+        ta.Update(ds.Equipment)
+        Assert.Equal(501D, row("PurchaseCost"))
 
         Dim fresh As New EvvaRixDataSet
         ta.Fill(fresh.Equipment)

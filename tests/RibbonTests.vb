@@ -235,6 +235,15 @@ Public Class RibbonTests
             Assert.Equal(names.OrderBy(Function(s) s, StringComparer.OrdinalIgnoreCase), names)
             Click(form.rbSaveChanges)
             Assert.Equal(1, Count("SELECT COUNT(*) FROM Equipment WHERE EquipID = @id AND ModelNo = 'MX-9'", edited))
+            Click(form.rbFilterSelected)
+            form.TabControl.SelectedTabPage = form.tabDetails
+            Application.DoEvents()
+            Ui.TypeInto(form.txtModelNo, "MX-10")
+            edited = Cur(form)("EquipID")
+            Click(form.rbDefaultSort)
+            Assert.NotEqual(edited, Cur(form)("EquipID"))
+            Click(form.rbSaveChanges)
+            Assert.Equal(1, Count("SELECT COUNT(*) FROM Equipment WHERE EquipID = @id AND ModelNo = 'MX-10'", edited))
         End Using
     End Sub
 

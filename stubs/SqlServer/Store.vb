@@ -48,7 +48,8 @@ Class Store
           End While
         End Using
         ' As SQL Server does, a decimal column stores a value converted to its declared scale:
-        ' 18250.75 in decimal(18,0) is 18251.
+        ' 18250.75 in decimal(18,0) is 18251. The triggers belong to this connection, which SQLite's
+        ' pool hands to a later login with them still set.
         Dim rounded As New List(Of String)
         For Each col As KeyValuePair(Of String, String) In Types(table)
           Dim c As New Column
@@ -57,7 +58,7 @@ Class Store
         Next
         If rounded.Count = 0 Then Continue For
         For Each change As String In {"INSERT", "UPDATE"}
-          Command(String.Format("CREATE TEMP TRIGGER [{0}_{1}] AFTER {1} ON [{0}] BEGIN UPDATE [{0}] SET {2} WHERE rowid = NEW.rowid; END",
+          Command(String.Format("CREATE TEMP TRIGGER IF NOT EXISTS [{0}_{1}] AFTER {1} ON [{0}] BEGIN UPDATE [{0}] SET {2} WHERE rowid = NEW.rowid; END",
                                 table, change, String.Join(", ", rounded)), Nothing).ExecuteNonQuery()
         Next
       Next
