@@ -102,6 +102,8 @@ Public Class RibbonTests
     Public Sub DeleteRemovesTheAssetWithItsChildRows()
         Dim asset As Guid = TestDb.AddAsset("Delete Me")
         Dim other As Guid = TestDb.AddAsset("Delete Keep")
+        TestDb.AddAsset("Delete Next")
+        TestDb.AddAsset("Delete Other")
         For Each insert As String In {"INSERT INTO Assemblies (AssemblyID, AssetID, Description) VALUES (@new, @id, 'Gone')",
                          "INSERT INTO Attachments (AttachID, ParentID, Link) VALUES (@new, @id, 'a.txt')",
                          "INSERT INTO Rec_Links (LinkID, ParentID, ChildID) VALUES (@new, @id, @o)",
@@ -116,10 +118,18 @@ Public Class RibbonTests
             Ui.Reply("WARNING", "No")
             Click(form.rbDBDelete)
             Assert.Equal(1, Count("SELECT COUNT(*) FROM Equipment WHERE EquipID = @id", asset))
+            form.TabControl.SelectedTabPage = form.tabLookup
+            Application.DoEvents()
             Ui.Reply("WARNING", "Yes")
             Click(form.rbDBDelete)
-            Assert.Equal(Cur(form)("Description"), form.txtDescription.Text)
-            Assert.Equal(form.bsAssets.Count, Ui.Find(Of DataGridView)(form.gridLookup, Function(g) True).Rows.Count)
+            Dim grid As DataGridView = Ui.Find(Of DataGridView)(form.gridLookup, Function(g) True)
+            Assert.Equal(form.bsAssets.Count, grid.Rows.Count)
+            Assert.Equal("Delete Next", Cur(form)("Description"))
+            Assert.Equal("Delete Next", form.txtDescription.Text)
+            Dim shown As Object = grid.CurrentRow.Cells("colDescription").Value
+            Assert.Equal(Cur(form)("Description"), shown)
+            Ui.ClickGridRow(grid, grid.CurrentRow.Index)
+            Assert.Equal(shown, Cur(form)("Description"))
         End Using
         Assert.Equal(0, Count("SELECT COUNT(*) FROM Equipment WHERE EquipID = @id", asset))
         Assert.Equal(0, Count("SELECT COUNT(*) FROM Assemblies WHERE AssetID = @id", asset))

@@ -86,6 +86,16 @@ Module Ui
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Clicks a grid's row, in its first column, with the left mouse button.</summary>
+    Public Sub ClickGridRow(ByVal grid As DataGridView, ByVal row As Integer)
+        Dim cell As Drawing.Rectangle = grid.GetCellDisplayRectangle(0, row, False)
+        Dim args As New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + 5, 0)
+        For Each handler As String In {"OnMouseDown", "OnMouseUp"}
+            GetType(DataGridView).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {args})
+        Next
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>Presses a key in the control of the form that has the focus, as the message loop passes it on.</summary>
     Public Sub PressKey(ByVal form As Form, ByVal key As Keys)
         Dim target As Control = If(Find(Of Control)(form, Function(c) c.Focused), form)

@@ -261,6 +261,7 @@ Namespace DevExpress.XtraGrid
             AddHandler grid.Scroll, Sub() PlaceFilterBoxes()
             AddHandler grid.ColumnWidthChanged, AddressOf ColumnMoved
             AddHandler grid.ColumnDisplayIndexChanged, AddressOf ColumnMoved
+            AddHandler grid.RowsRemoved, AddressOf RowsRemoved
         End Sub
 
         Public Property MenuManager As Object
@@ -356,6 +357,15 @@ Namespace DevExpress.XtraGrid
             If rebuilding Then Return
             ReadBackColumns()
             PlaceFilterBoxes()
+        End Sub
+
+        ''' <summary>
+        ''' Mono's grid, removing its current row, moves the source to the row after it as counted before
+        ''' the removal, one past the row it then shows; the shown row is made current again.
+        ''' </summary>
+        Private Sub RowsRemoved(sender As Object, e As DataGridViewRowsRemovedEventArgs)
+            Dim bs As BindingSource = TryCast(source, BindingSource)
+            If bs IsNot Nothing AndAlso grid.CurrentRow IsNot Nothing Then bs.Position = grid.CurrentRow.Index
         End Sub
 
         ''' <summary>Takes the user's column order and widths from the grid back into the view's columns.</summary>
