@@ -1,4 +1,4 @@
-Imports DevExpress.XtraBars
+﻿Imports DevExpress.XtraBars
 Imports JaltaVan
 
 <Collection("Database")>
@@ -230,7 +230,17 @@ Public Class RibbonTests
             Assert.True(form.GridView3.OptionsView.ShowAutoFilterRow)
             Dim grid As DataGridView = Ui.Find(Of DataGridView)(form.gridLookup, Function(g) True)
             Dim filterBox As TextBox = Ui.Find(Of TextBox)(form.gridLookup, Function(t) TypeOf t.Tag Is DataGridViewColumn AndAlso CType(t.Tag, DataGridViewColumn).DataPropertyName = "Description")
-            For Each typed In {"Z", "Zq", ""}
+            form.TabControl.SelectedTabPage = form.tabDetails
+            Application.DoEvents()
+            Ui.TypeInto(form.txtModelNo, "MX-8")
+            Dim hidden As Guid = Cur(form)("EquipID")
+            form.TabControl.SelectedTabPage = form.tabLookup
+            filterBox.Text = "Z"
+            Application.DoEvents()
+            Assert.Equal(-1, form.bsAssets.Find("EquipID", hidden))
+            Click(form.rbSaveChanges)
+            Assert.Equal(1, Count("SELECT COUNT(*) FROM Equipment WHERE EquipID = @id AND ModelNo = 'MX-8'", hidden))
+            For Each typed In {"Zq", ""}
                 filterBox.Text = typed
                 Application.DoEvents()
             Next

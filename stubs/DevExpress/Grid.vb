@@ -415,6 +415,7 @@ Namespace DevExpress.XtraGrid
             End If
             appliedFilter = String.Join(" AND ", parts)
             If bs.Filter = appliedFilter Then Return
+            bs.EndEdit() ' as a grid moving its focused row, the row being edited is posted first
             bs.Position = 0 ' Mono leaves the position past the end of a list the filter shortens
             bs.Filter = appliedFilter
         End Sub
