@@ -38,8 +38,7 @@ Partial Class frmMainAssets
         drv.Item("IsSub") = False
         drv.Item("Selected") = False
         AddingRecord = False
-        bsAssets.ResetBindings(False)
-        UpdateCurrent()
+        bsAssets.ResetBindings(False) ' its ListChanged shows the new row through bsAssets_CurrentChanged
         TabControl.SelectedTabPage = tabDetails
         txtDescription.Focus()
     End Sub
@@ -58,8 +57,7 @@ Partial Class frmMainAssets
         Next
         EvvaRixDataSet.RejectChanges()
         AddingAsset = False
-        bsAssets.ResetBindings(False)
-        UpdateCurrent()
+        bsAssets.ResetBindings(False) ' its ListChanged shows the restored row through bsAssets_CurrentChanged
     End Sub
 
     ''' <summary>Deletes the current asset with its child rows; SaveAll writes the child deletions first.</summary>
