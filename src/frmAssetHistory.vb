@@ -74,11 +74,13 @@ Public Class frmAssetHistory
                 If InStr(strError, "currency") > 0 Then
 
                     Try
-                        EvvaRixDataSet.EquipLog.Merge(EvvaRixDataSet.EquipLog)
+                        Dim dtFresh As DataTable = EvvaRixDataSet.EquipLog.Clone()
+                        taEquipLog.Adapter.Fill(dtFresh)
+                        EvvaRixDataSet.EquipLog.Merge(dtFresh, True)
                         bsEquipLog.EndEdit()
                         taEquipLog.Update(EvvaRixDataSet.EquipLog)
                     Catch ex2 As Exception
-                        MessageBox.Show(ex.Message, "Save History", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        MessageBox.Show(ex2.Message, "Save History", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
                 Else
                     MessageBox.Show(ex.Message, "Save Historys", MessageBoxButtons.OK, MessageBoxIcon.Error)
