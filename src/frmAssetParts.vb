@@ -81,12 +81,12 @@ Public Class frmAssetParts
     Dim dr As DataRow
     adp.Fill(tbl)
     Dim sqlCon As SqlConnection = New SqlConnection(strMainConnect)
-    sqlCon.Open()
     Dim cmd As SqlCommand = New SqlCommand(strDelete, sqlCon)
     cmd.Parameters.AddWithValue("RecID_del", RecGuid)
     ' The SubID row must still exist; Rows(0) is read before the Try, so an empty result throws to
     ' the caller.
     dr = tbl.Rows(0)
+    sqlCon.Open()
     Try
       cmd.ExecuteNonQuery()
       ' Marks the row Unchanged, so the later adp.Update finds no pending change for it; the
@@ -122,9 +122,7 @@ Public Class frmAssetParts
       dataAdapter.Fill(Data)
       bsAssetParts.DataSource = Data
     Catch ex As SqlException
-        MessageBox.Show("To run this example, replace the value of the " +
-            "connectionString variable with a connection string that is " +
-            "valid for your system.")
+        MessageBox.Show(ex.Message, "Load Data Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Try
   End Sub
 
