@@ -214,6 +214,7 @@ Module modc1AssetRpts
         AssetWarranty(doc, rdr)
         '     Vehicle Information
         AssetVehicleInfo(doc, rdr)
+        rdr.Close()
         ' Completed
         Dim rVal As Boolean = False
         Dim prVue As New SSTPreview.sstPreview
@@ -545,6 +546,7 @@ Module modc1AssetRpts
         AssemblyHeader(doc, rdr)
         '     Assembly Fields
         AssemblyInfo(doc, rdr)
+        rdr.Close()
         ' Completed
         Dim rVal As Boolean = False
         Dim prVue As New SSTPreview.sstPreview
@@ -668,6 +670,7 @@ Module modc1AssetRpts
                 End If
                 RndrCell(tbl, tRow, 17, cellVal, 7, , "Center")
             End If
+            rdr.Close()
         End If
     End Function
 
@@ -796,6 +799,7 @@ Module modc1AssetRpts
             End If
             EquipIDHeader(doc, rdr)
         End If
+        rdr.Close()
     End Sub
 
     ''' <summary>
@@ -976,6 +980,7 @@ Module modc1AssetRpts
                 RndrCell(tbl, tRow, 9, cDesc, 7, , "Left")
                 tbl.Cells(tRow, 9).SpanCols = 3
             End If
+            rdr.Close()
         End If
     End Sub
 
@@ -1156,6 +1161,7 @@ Module modc1AssetRpts
                 End If
                 tbl.Cells(tRow, 13).SpanCols = 2
             End If
+            rdr.Close()
         End If
     End Function
 
@@ -1418,9 +1424,7 @@ Module modc1AssetRpts
             ' therefore prints nothing, and every later one prints the gap since the prior
             ' replacement.
             Do While rdr.Read
-                ' cRow advances on every record, including those that print nothing, so unmatched
-                ' records leave empty rows in the table.
-                cRow += 1
+                ' cRow advances only when a record prints a row, so the table holds no empty rows.
                 nPartGuid = rdr.Item("PartID")
                 ' PartID and CompletionDate are assigned without a null check, so RptSql must
                 ' return both non-null for every record, along with TaskID and PName.
@@ -1432,6 +1436,7 @@ Module modc1AssetRpts
                 End If
                 '      Add desired info
                 If nPartGuid = cPartID Then
+                    cRow += 1
                     ' DateInterval.Month counts calendar-month boundaries crossed, not whole
                     ' months elapsed. From the last day of one month to the first day of the next,
                     ' Days is 1 and Months is 1. FormatNumber with one decimal shows 74 days as

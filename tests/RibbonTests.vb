@@ -417,6 +417,8 @@ Public Class RibbonTests
             Dim pages As String = Preview(form.rbRptPredictive)
             Assert.Contains("Fan Belt", pages)
             Assert.Contains("60.0", pages)
+            ' The first replacement prints no row, and it leaves no empty one under the heading.
+            Assert.Matches("Inventory Item[^\n]*\n *Fan Belt", pages)
         End Using
     End Sub
 
