@@ -572,11 +572,11 @@ Module modWorkFunctions
         Dim updateTable As New DataTable("Instructions")
         da.Fill(updateTable)
         cn = New SqlConnection(connectString)
-        cn.Open()
         cb = New SqlCommand(updateString, cn)
         ' The instruction row must exist. Rows(0) is read outside any Try, so a missing
         ' InstructGuid throws straight to the caller.
         updateDR = updateTable.Rows(0)
+        cn.Open()
         updateDR("Instructions") = NewInstructions
         updateDR("InstructID") = InstructGuid
         cb.Parameters.AddWithValue("@InstructID_New", updateDR("InstructID"))
