@@ -14,7 +14,7 @@ Partial Class frmMainAssets
     ''' Applies the saved skin and grid layout, loads all data, fills the lookup lists, then applies
     ''' the user's rights last, so the rights act on fully filled controls.
     ''' </summary>
-    Private Sub ucEquipment_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMainAssets_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim uLF As UserLookAndFeel
 
