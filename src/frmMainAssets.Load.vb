@@ -45,14 +45,14 @@ Partial Class frmMainAssets
         RefreshData()
         AddingRecord = False
         UpdateCurrent()
-        modAssets.FillQuickCombo(cboManufacturer, 4010, False)
-        modAssets.FillQuickCombo(cboClassification, 20, False)
-        modAssets.FillQuickCombo(cboAccount, 4008, False)
-        modAssets.FillQuickCombo(cboLeaseCompany, 4034, False)
-        modAssets.FillQuickCombo(cboSpecialField, 4012, False)
-        modAssets.FillQuickCombo(cboLocation, 10, False)
-        modAssets.FillQuickCombo(cboBuilding, 4014, False)
-        modAssets.FillQuickCombo(cboRoom, 4016, False)
+        modAssets.FillQuickCombo(cboManufacturer, Asset_Maker, False)
+        modAssets.FillQuickCombo(cboClassification, Gen_Class, False)
+        modAssets.FillQuickCombo(cboAccount, Asset_Account, False)
+        modAssets.FillQuickCombo(cboLeaseCompany, Asset_LeaseCo, False)
+        modAssets.FillQuickCombo(cboSpecialField, Asset_Special, False)
+        modAssets.FillQuickCombo(cboLocation, Gen_Location, False)
+        modAssets.FillQuickCombo(cboBuilding, Asset_Building, False)
+        modAssets.FillQuickCombo(cboRoom, Asset_Room, False)
         ' Clearing first keeps the list from growing duplicates if this runs again. The blank
         ' first entry lets ownership be left unset.
         With cboOwnership.Properties.Items
