@@ -331,7 +331,7 @@ Partial Class frmMainAssets
     ''' </summary>
     Private Function DateRange(ByVal dateColumn As String) As String
         Dim pDR As New sstMainLookups.clsLookups
-        If pDR.ShowDateRange(True, "", "") <> 1 Then Return Nothing
+        If pDR.ShowDateRange(True, "", "") <> DialogResult.OK Then Return Nothing
         If pDR.DRAll Then Return ""
         Return dateColumn & " >= '" & Format(pDR.DRStart, "MM/dd/yyyy") & "' AND " & dateColumn & " <= '" & Format(pDR.DREnd, "MM/dd/yyyy") & "'"
     End Function

@@ -1312,8 +1312,8 @@ Module modc1AssetRpts
         Dim doc As C1PrintDocument
         Dim rptDate As String
         Dim rptFinish As String
-        ' Proceeds only when the date dialog returns 1; any other result leaves without a report.
-        If pDR.ShowDateRange(True, "", "") = 1 Then
+        ' Proceeds only when the date dialog returns OK; any other result leaves without a report.
+        If pDR.ShowDateRange(True, "", "") = DialogResult.OK Then
             rptDate = Format(pDR.DRStart, "MM/dd/yyyy")
             rptFinish = Format(pDR.DREnd, "MM/dd/yyyy")
             Dim pSQL As String = "SELECT * FROM EquipLog WHERE EquipID = '" & RecID.ToString & "' "
