@@ -66,8 +66,7 @@ Public Class frmAssetParts
     End With
     drSub.EndEdit()
     tblSubAsset.Rows.Add(drSub)
-    Dim Res As Boolean = PostMainChanges("Asset_Parts", MainData)
-    CreateNewRecord = Res
+    CreateNewRecord = PostMainChanges("Asset_Parts", MainData)
   End Function
 
   Private Function RemovePart(ByVal RecGuid As Guid) As Boolean
@@ -138,8 +137,7 @@ Public Class frmAssetParts
         ' Only Yes deletes; No and Cancel both leave the list as it is.
         Dim WinResult = MessageBox.Show(qstMessage, "WARNING", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning)
         If WinResult = Windows.Forms.DialogResult.Yes Then
-          Dim RemOK = RemovePart(CType(drCurView.Item("SubID"), Guid))
-          If RemOK = True Then
+          If RemovePart(CType(drCurView.Item("SubID"), Guid)) = True Then
             RefreshData()
           Else
           End If
@@ -152,12 +150,10 @@ Public Class frmAssetParts
     ElseIf e.Button.ButtonType = DevExpress.XtraEditors.NavigatorButtonType.Append Then
       'Bill of Materials Add
       e.Handled = True
-      Dim strLookup As New sstMainLookups.clsLookups()
-      Dim retRes = strLookup.ShowParts(MainConnect, False, False, "")
+      Dim lookup As New sstMainLookups.clsLookups()
 
-      If retRes = DialogResult.OK Then
-        Dim Res As Boolean = CreateNewRecord(strLookup.recUID)
-        If Res = True Then
+      If lookup.ShowParts(MainConnect, False, False, "") = DialogResult.OK Then
+        If CreateNewRecord(lookup.recUID) = True Then
           RefreshData()
         End If
       End If
