@@ -873,25 +873,25 @@ Module modc1AssetRpts
             doc.Body.Children.Add(EqRec)
         End If
         '    Create Header For every Work Order
-        Dim tbl As SqlDataReader
+        Dim rdrWO As SqlDataReader
         Try
-            tbl = WODataReader(rptSQL)
+            rdrWO = WODataReader(rptSQL)
         Catch ex As Exception
             Exit Sub
         End Try
         Dim renArea As New C1.C1Preview.RenderArea
         Dim rtable As New C1.C1Preview.RenderTable
-        If tbl.HasRows Then
-            Do While tbl.Read
+        If rdrWO.HasRows Then
+            Do While rdrWO.Read
                 '      Add table column heading
                 If cRow = 0 Then
-                    AssetWORow(tbl.Item("UniqueID"), doc, rtable, 0, True)
+                    AssetWORow(rdrWO.Item("UniqueID"), doc, rtable, 0, True)
                 End If
                 ' Each work order re-reads its WorkOrders record and then its parts and labor, so
                 ' N work orders cost 3N further queries.
                 cRow += 1
                 '      Add table  and meat
-                AssetWORow(tbl.Item("UniqueID"), doc, rtable, cRow)
+                AssetWORow(rdrWO.Item("UniqueID"), doc, rtable, cRow)
             Loop
             rtable.Style.GridLines.All = C1.C1Preview.LineDef.Default
             ' The work-order table goes into EqRec, which is already in the body right after the
@@ -899,7 +899,7 @@ Module modc1AssetRpts
             EqRec.Children.Add(rtable)
             doc.Body.Children.Add(renArea)
         End If
-        tbl.Close()
+        rdrWO.Close()
         rdr.Close()
         Dim prVue As New SSTPreview.sstPreview
         prVue.ShowDocument(doc, pntAction.paPreview, "")
